@@ -1,0 +1,50 @@
+Partial Class DormeLio
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents But_Start As System.Windows.Forms.Button
+    Friend WithEvents But_End As System.Windows.Forms.Button
+    Friend WithEvents But_LocationNEW As System.Windows.Forms.Button
+    Friend WithEvents But_DayBACKUP As System.Windows.Forms.Button
+    Friend WithEvents But_BACK As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label_Demonstration As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label_upDate As System.Windows.Forms.Label
+    Friend WithEvents But_MainHelp As System.Windows.Forms.Button
+    Friend WithEvents Label_Version As System.Windows.Forms.Label
+    Friend WithEvents Label_Ver As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents But_Vup As System.Windows.Forms.Button
+    Friend WithEvents But_BackupDrive As System.Windows.Forms.Button
+    Friend WithEvents JALVOLINDataSet As JALVOLIN.JALVOLINDataSet
+    Friend WithEvents KankyouBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents KankyouTableAdapter As JALVOLIN.JALVOLINDataSetTableAdapters.KankyouTableAdapter
+    Friend WithEvents TableAdapterManager As JALVOLIN.JALVOLINDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Label_Callsign As System.Windows.Forms.Label
+    Friend WithEvents But_KENAN As System.Windows.Forms.Button
+    Friend WithEvents Group_Kankyou As System.Windows.Forms.GroupBox
+    Friend WithEvents But_Kankyou As System.Windows.Forms.Button
+    Friend WithEvents KankyouDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents But_KankyouEnd As System.Windows.Forms.Button
+    Friend WithEvents TextKanHelp As System.Windows.Forms.TextBox
+    Public WithEvents KankyouBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents But_GAKU_TextPut As System.Windows.Forms.Button
+    Friend WithEvents But_ReadON As System.Windows.Forms.Button
+    Friend WithEvents But_KanUP As System.Windows.Forms.Button
+    Friend WithEvents But_KankyouRefresh As System.Windows.Forms.Button
+    Friend WithEvents Text_KanKen As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Group_Kaishi As System.Windows.Forms.GroupBox
+    Friend WithEvents ConfigEdit As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,4 @@
+Partial Class Pedition
+    Inherits System.Windows.Forms.Form
+
+End Class

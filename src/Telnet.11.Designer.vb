@@ -1,0 +1,54 @@
+Partial Class Telnet
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents HidouDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents DXCCnoDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents DXsinseiDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents JALVOLINDataSet As JALVOLINDataSet
+    Friend WithEvents TelNetBindingSource As BindingSource
+    Friend WithEvents TelNetTableAdapter As JALVOLINDataSetTableAdapters.TelNetTableAdapter
+    Friend WithEvents HAMCANDataGridView As DataGridView
+    Friend WithEvents HAMLOGDataGridView As DataGridView
+    Friend WithEvents PedStationBindingSource As BindingSource
+    Friend WithEvents PedStationTableAdapter As JALVOLINDataSetTableAdapters.pedStationTableAdapter
+    Friend WithEvents PedStationDataGridView As DataGridView
+    Friend WithEvents TelnetBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As ToolStripSeparator
+    Friend WithEvents Timer_TelnetDEL As Timer
+    Friend WithEvents List_Club As ListBox
+    Friend WithEvents But_MemoCulb As Button
+    Friend WithEvents But_MemoPed As Button
+    Friend WithEvents But_MemoWon As Button
+    Friend WithEvents Chec_NenkanOto As CheckBox
+    Private WithEvents Check_Band As CheckBox
+    Friend WithEvents Chec_Stop As CheckBox
+    Friend WithEvents Check_QsoJoukyou As CheckBox
+    Friend WithEvents But_PedDel As Button
+    Friend WithEvents Label_Ped As Label
+    Private WithEvents Check_Memo As CheckBox
+    Friend WithEvents Check_DispFT8 As CheckBox
+    Friend WithEvents Check_DispJT65 As CheckBox
+    Friend WithEvents Check_DispPSK As CheckBox
+    Friend WithEvents Check_DispRTTY As CheckBox
+    Friend WithEvents Check_DispCW As CheckBox
+    Friend WithEvents Check_DispSSB As CheckBox
+    Friend WithEvents Label3 As Label
+    Protected WithEvents But_ReUpdate As Button
+    Friend WithEvents Check_ALLorYEAR As CheckBox
+    Friend WithEvents HAMCANBindingSource As BindingSource
+    Friend WithEvents HAMCANTableAdapter As JALVOLINDataSetTableAdapters.HAMCANTableAdapter
+    Friend WithEvents HAMLOGBindingSource As BindingSource
+    Friend WithEvents HAMLOGTableAdapter As JALVOLINDataSetTableAdapters.HAMLOGTableAdapter
+    Friend WithEvents QSOnoDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents CallsignDataGridViewTextBoxColumn1 As DataGridViewTextBoxColumn
+    Friend WithEvents DateTimeDataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+    Friend WithEvents ModeDataGridViewTextBoxColumn2 As DataGridViewTextBoxColumn
+End Class

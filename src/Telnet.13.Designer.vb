@@ -1,0 +1,56 @@
+Partial Class Telnet
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents C20DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents S20DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents R20DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C17DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents S17DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents R17DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C15DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents S15DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents R15DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C12DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents S12DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents R12DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C10DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents S10DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents R10DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents F10DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents C06DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents S06DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents R06DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents F06DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SA02DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PotoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents YOBIDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MEMO1DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents But_Option As Button
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Radio_AllMode As RadioButton
+    Friend WithEvents Radio_FT8 As RadioButton
+    Friend WithEvents Radio_JT As RadioButton
+    Friend WithEvents Radio_PSK As RadioButton
+    Friend WithEvents Radio_RTTY As RadioButton
+    Friend WithEvents Radio_CW As RadioButton
+    Friend WithEvents Radio_SSB As RadioButton
+    Friend WithEvents Label_StokTIme As Label
+    Friend WithEvents Check_TimOnOff As CheckBox
+    Friend WithEvents Butt_Ft As Button
+    Friend WithEvents Butt_FH As Button
+    Private WithEvents Check_Voice As CheckBox
+    Friend WithEvents But_MordChange As Button
+    Friend WithEvents Group_Mode As GroupBox
+    Friend WithEvents Text_DelFrq As TextBox
+    Friend WithEvents Text_DelCall As TextBox
+    Friend WithEvents Combo_MordChange As ComboBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents But_MordChangeRun As Button
+    Friend WithEvents But_MordChangeEnd As Button
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label8 As Label
+    Friend WithEvents But_Nen_New As Button
+    Friend WithEvents NumericUpDown_Nen As NumericUpDown
+    Friend WithEvents pedStationBindingNavigator As BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem1 As ToolStripLabel
+End Class

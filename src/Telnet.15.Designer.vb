@@ -1,0 +1,55 @@
+Partial Class Telnet
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents But_FT8option As System.Windows.Forms.Button
+    Friend WithEvents GroupOption As System.Windows.Forms.GroupBox
+    Friend WithEvents Check_Pre_Ft As System.Windows.Forms.CheckBox
+    Friend WithEvents But_FT8tourokuCHK As System.Windows.Forms.Button
+    Friend WithEvents Check_Disp4to6 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_AllinTelnet As System.Windows.Forms.CheckBox
+    Friend WithEvents But_ReUpdateAll As System.Windows.Forms.Button
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents HAMXCBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents HAMXCTableAdapter As JALVOLIN.JALVOLINDataSetTableAdapters.HAMXCTableAdapter
+    Friend WithEvents HAMXCDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridViewTextBoxColumn20 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn22 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn23 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents But_FTaddress As System.Windows.Forms.Button
+    Friend WithEvents Text_WsjtAddress As System.Windows.Forms.TextBox
+    Friend WithEvents Text_JtdxAddress As System.Windows.Forms.TextBox
+    Friend WithEvents But_JtFtData As System.Windows.Forms.Button
+    Friend WithEvents But_DispLocationCLS As System.Windows.Forms.Button
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Combo_KenFile As System.Windows.Forms.ComboBox
+    Friend WithEvents Text_FontPoint As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Chec_NenkanOtoJA As System.Windows.Forms.CheckBox
+    Friend WithEvents Text_Hyoujisu As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Tani As System.Windows.Forms.Label
+    Friend WithEvents Check_DispFT4 As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_FtStart As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_Sauce As System.Windows.Forms.CheckBox
+    Friend WithEvents Chec_Lotw As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_Manager As System.Windows.Forms.CheckBox
+    Friend WithEvents But_NenListBuild As System.Windows.Forms.Button
+    Friend WithEvents Chec_TelInChk As System.Windows.Forms.CheckBox
+    Friend WithEvents Check_YearNew As System.Windows.Forms.CheckBox
+    Friend WithEvents But_NenNewPic As System.Windows.Forms.Button
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Chec_DispReverse As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Check_FT_Henkan As System.Windows.Forms.CheckBox
+    Friend WithEvents But_DelDupe As System.Windows.Forms.Button
+    Friend WithEvents Label_Sawnd As System.Windows.Forms.Label
+    Friend WithEvents Check_Dxcc_VoiceOFF As System.Windows.Forms.CheckBox
+    Friend WithEvents Text_Torikomisaki As System.Windows.Forms.TextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Check_Kakunin As System.Windows.Forms.CheckBox
+    Friend WithEvents Chec_NotDel As System.Windows.Forms.CheckBox
+    Friend WithEvents Text_HyujiMojisu As System.Windows.Forms.TextBox
+    Friend WithEvents Combo_Web As System.Windows.Forms.ComboBox
+End Class
