@@ -47,4 +47,20 @@ Partial Class DormeLio
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Group_Kaishi As System.Windows.Forms.GroupBox
     Friend WithEvents ConfigEdit As System.Windows.Forms.Button
+    Friend WithEvents Group_Config As System.Windows.Forms.GroupBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents But_Exit As System.Windows.Forms.Button
+    Friend WithEvents But_Kakicomi As System.Windows.Forms.Button
+    Friend WithEvents Text_Edit As System.Windows.Forms.TextBox
+    Friend WithEvents Combo_Bunrui As System.Windows.Forms.ComboBox
+    Friend WithEvents Label_License As System.Windows.Forms.Label
+    Friend WithEvents But_QuickAssist As System.Windows.Forms.Button
+    Friend WithEvents But_FuyouDT As System.Windows.Forms.Button
+    Friend WithEvents But_ML As System.Windows.Forms.Button
+    Friend WithEvents But_AllCopy As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn14 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn21 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn28 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Yobi As System.Windows.Forms.DataGridViewTextBoxColumn
 End Class

@@ -4,6 +4,132 @@ Imports System.Net.Mail
 Partial Friend Class DormeLio
     Inherits System.Windows.Forms.Form
 
+#Region " 開始画面 "
+
+    Private Sub DormeLio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            '環境設定テーブルの読込（他のフォームは KankyouBindingSource / KankyouDataGridView から設定を読む）
+            Me.KankyouTableAdapter.Fill(Me.JALVOLINDataSet.Kankyou)
+
+            '開始画面（Group_Kaishi）だけの大きさにする
+            Me.ClientSize = New Size(Group_Kaishi.Width + 6, Group_Kaishi.Height + 6)
+            Group_Kaishi.Location = New Point(3, 3)
+
+            'ユーザー情報　UsData(0)=コールサイン　UsData(1)=ＰＣ名
+            Call KanRead("Callsign")
+            UsData(0) = Trim(KanReDt)
+            UsData(1) = Environment.MachineName
+            Label_Callsign.Text = UsData(0)
+
+            'メッセージ画面（Tbox）の表示を許可する
+            FormOnOff(0) = "1"
+            FormOnOff(2) = "1"
+        Catch ex As Exception
+            ErrRight("★　「開始画面　起動」で次のエラーがありました。 " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    '開始：ログ画面（Main）を開く。この画面はアプリケーションのメインフォームなので閉じない
+    Private Sub But_Start_Click(sender As Object, e As EventArgs) Handles But_Start.Click
+        Try
+            Main.Show()
+            Main.Activate()
+        Catch ex As Exception
+            ErrRight("★　「開始ボタン」で次のエラーがありました。 " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    '終了：メインフォームを閉じてプログラムを終える
+    Private Sub But_End_Click(sender As Object, e As EventArgs) Handles But_End.Click
+        Me.Close()
+    End Sub
+
+#End Region
+
+#Region " 環境設定 "
+
+    '環境設定画面を開く（Main.But_Kankyou_Click からも呼ばれる）
+    Friend Sub But_Kankyou_Click(sender As Object, e As EventArgs) Handles But_Kankyou.Click
+        Try
+            KankyouBindingSource.RemoveFilter()
+            Group_Kaishi.Visible = False
+            Group_Kankyou.Dock = DockStyle.Fill
+            Group_Kankyou.Visible = True
+            Me.Show()
+            Me.WindowState = FormWindowState.Maximized
+            Me.Activate()
+            KankyouDataGridView.Focus()
+        Catch ex As Exception
+            ErrRight("★　「環境設定画面　表示」で次のエラーがありました。 " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    '項目名の検索（Enter で抽出）
+    Private Sub Text_KanKen_KeyDown(sender As Object, e As KeyEventArgs) Handles Text_KanKen.KeyDown
+        If e.KeyCode <> Keys.Enter Then Exit Sub
+        e.SuppressKeyPress = True
+        Try
+            Dim Ken As String = Trim(Text_KanKen.Text).Replace("'", "''")
+            KankyouBindingSource.RemoveFilter()
+            If Len(Ken) > 0 Then
+                KankyouBindingSource.Filter = "Koumoku Like '*" & Ken & "*'"
+            End If
+        Catch ex As Exception
+            ErrRight("★　「環境設定　検索」で次のエラーがありました。 " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    '分類（Yobi）で抽出
+    Private Sub Combo_Bunrui_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Bunrui.SelectedIndexChanged
+        Try
+            If Combo_Bunrui.SelectedIndex < 0 Then Exit Sub
+            KankyouBindingSource.RemoveFilter()
+            KankyouBindingSource.Filter = "Yobi = '" & Combo_Bunrui.SelectedItem.ToString.Replace("'", "''") & "'"
+        Catch ex As Exception
+            ErrRight("★　「環境設定　分類抽出」で次のエラーがありました。 " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    'リフレッシュ（Esc）：抽出を解除し、データベースから読み直す
+    Private Sub But_KankyouRefresh_Click(sender As Object, e As EventArgs) Handles But_KankyouRefresh.Click
+        Try
+            KankyouBindingSource.RemoveFilter()
+            Me.KankyouTableAdapter.Fill(Me.JALVOLINDataSet.Kankyou)
+        Catch ex As Exception
+            ErrRight("★　「環境設定　リフレッシュ」で次のエラーがありました。 " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub DormeLio_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+        If e.KeyCode = Keys.Escape AndAlso Group_Kankyou.Visible Then
+            e.Handled = True
+            But_KankyouRefresh_Click(Nothing, Nothing)
+        End If
+    End Sub
+
+    '終了：修正をデータベースへ書き込み、開始画面へ戻る
+    Private Sub But_KankyouEnd_Click(sender As Object, e As EventArgs) Handles But_KankyouEnd.Click
+        Try
+            Me.Validate()
+            KankyouBindingSource.EndEdit()
+            Me.KankyouTableAdapter.Update(Me.JALVOLINDataSet.Kankyou)
+            KankyouBindingSource.RemoveFilter()
+
+            Call KanRead("Callsign")
+            UsData(0) = Trim(KanReDt)
+            Label_Callsign.Text = UsData(0)
+
+            Group_Kankyou.Visible = False
+            Group_Kankyou.Dock = DockStyle.None
+            Me.WindowState = FormWindowState.Normal
+            Group_Kaishi.Visible = True
+        Catch ex As Exception
+            ErrRight("★　「環境設定　書き込み」で次のエラーがありました。 " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
 #Region " Mail AutoTransmission "
 
     Friend Sub Mail_Transmission(ByVal body As String, ByVal Heder As String)

@@ -10,7 +10,6 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Partial Friend Class Telnet
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents UnifiedTimer As Timer
 
     Private Sub InitUnifiedTimer()
 

@@ -866,9 +866,11 @@ Public Class Work
             ' Quit runs in the Finally, so the hidden Excel instance is asked to close even when
             ' writing or saving failed.
             xlApp.Quit()
+            If System.Runtime.InteropServices.Marshal.IsComObject(xlApp) Then
             System.Runtime.InteropServices.Marshal.ReleaseComObject(xlSheet)
             System.Runtime.InteropServices.Marshal.ReleaseComObject(xlBook)
             System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+            End If
         End Try
     End Sub
     ''' <summary>

@@ -1,4 +1,4 @@
-Namespace Microsoft.Office.Interop
+Namespace Global.Microsoft.Office.Interop
     ''' <summary>
     ''' Declares no members, so this name resolves to an empty type.
     ''' </summary>
