@@ -16,4 +16,15 @@ Friend Module TestDb
         Return dir
     End Function
 
+    Private programDir As String
+
+    ''' <summary>
+    ''' フォームの既定インスタンスは最初の接続を持ち続けるので、フォームを通すテストは一つのフォルダを共有する。
+    ''' </summary>
+    Friend Function UseProgramDir() As String
+        If programDir Is Nothing Then programDir = NewMainDir()
+        JALVOLIN.Module1.JALVOLIN_MainDir = programDir
+        Return programDir
+    End Function
+
 End Module
