@@ -222,13 +222,13 @@ Partial Friend Class Main
         End If
 
         HAMCANBindingSource.Position = pos
+        Label_GL.Text = Trim(ColStr(CType(HAMCANBindingSource(pos), DataRowView), "GL"))
         If SetWork Then
             Dim cr As DataRowView = CType(HAMCANBindingSource(pos), DataRowView)
             Text_PRE.Text = If(Len(pre) > 0 AndAlso pre <> "???", pre, Trim(ColStr(cr, "PRE")))
             Text_DXno.Text = Trim(ColStr(cr, "DXCCno"))
             Text_QTH.Text = Trim(ColStr(cr, "CAN"))
             Text_ZONE.Text = Trim(ColStr(cr, "ZONE"))
-            Label_GL.Text = Trim(ColStr(cr, "GL"))
         End If
         Return True
     End Function

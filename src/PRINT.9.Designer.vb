@@ -121,18 +121,20 @@ Partial Class PRINT
         'Label9
         '
         Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Takaoゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label9.ForeColor = System.Drawing.Color.Red
-        Me.Label9.Location = New System.Drawing.Point(6, 47)
+        Me.Label9.Location = New System.Drawing.Point(6, 48)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(65, 12)
+        Me.Label9.Size = New System.Drawing.Size(65, 11)
         Me.Label9.TabIndex = 46
         Me.Label9.Text = "コールサイン"
         '
         'Label8
         '
         Me.Label8.AutoSize = True
+        Me.Label8.Font = New System.Drawing.Font("Takaoゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label8.ForeColor = System.Drawing.Color.Red
-        Me.Label8.Location = New System.Drawing.Point(6, 162)
+        Me.Label8.Location = New System.Drawing.Point(6, 161)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(65, 84)
         Me.Label8.TabIndex = 47
@@ -141,10 +143,11 @@ Partial Class PRINT
         'Label42
         '
         Me.Label42.AutoSize = True
+        Me.Label42.Font = New System.Drawing.Font("Takaoゴシック", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label42.ForeColor = System.Drawing.Color.Red
-        Me.Label42.Location = New System.Drawing.Point(6, 254)
+        Me.Label42.Location = New System.Drawing.Point(6, 255)
         Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(65, 12)
+        Me.Label42.Size = New System.Drawing.Size(65, 11)
         Me.Label42.TabIndex = 48
         Me.Label42.Text = "Ｖｉａ"
         '
@@ -155,7 +158,7 @@ Partial Class PRINT
         Me.Label35.Name = "Label35"
         Me.Label35.Size = New System.Drawing.Size(210, 12)
         Me.Label35.TabIndex = 49
-        Me.Label35.Text = "ﾌｫﾝﾄは 9,10,12,16,18,20,36 のいずれか"
+        Me.Label35.Text = "ﾌｫﾝﾄ：9,10,12,16,18,20,36"
         '
         'Label20
         '

@@ -82,7 +82,7 @@ Partial Friend Class Telnet
         End If
     End Sub
 
-    Private Sub But_WEB_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub But_WEB_MouseDown(sender As Object, e As MouseEventArgs) Handles But_WWken.MouseDown
         Select Case (e.Button)
             ' Only the middle button and XButton2 show help. Other buttons do nothing here.
             Case MouseButtons.Middle, MouseButtons.XButton2      ' マウスの真ん中ボタンが押された場合

@@ -226,7 +226,7 @@ Partial Class Telnet
         My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
     End Sub
 
-    Private Sub But_DelQSO_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub But_DelQSO_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles But_DelDupe.MouseDown
         ' Only the middle and XButton2 buttons open the help text; other buttons do nothing here.
         Select Case e.Button
             '中回転ボタンを判定する

@@ -387,7 +387,7 @@ Partial Class Telnet
         End Try
     End Sub
 
-    Private Sub Chec_Beacon_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub Chec_Beacon_MouseDown(sender As Object, e As MouseEventArgs) Handles Check_Beacon.MouseDown
         Select Case e.Button   ' イベントが起した マウスのボタンの状態で分岐
             ' The middle button and XButton2 both show the help text.
             Case MouseButtons.Middle, MouseButtons.XButton2  ' マウスの中ボタンを押した場合

@@ -189,7 +189,7 @@ Partial Friend Class Telnet
         End Try
     End Sub
 
-    Private Sub But_PedEndCheck_Click(sender As Object, e As EventArgs)
+    Private Sub But_PedEndCheck_Click(sender As Object, e As EventArgs) Handles But_PedEndCheck.Click
         ' 終了ペディション個別チェック
         Dim I_stc As Integer
         Dim Cont As Integer

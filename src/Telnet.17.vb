@@ -296,10 +296,9 @@ Partial Friend Class Telnet
             JA_DX = "DX"
         End If
 
-        ' ＪＡでのオフバンド（周波数注意）
+        ' ＪＡでのオフバンド（周波数注意）：登録時に交信状況欄へ付ける
         If kHz > 0 AndAlso Not JaBandOK(kHz) Then
             Frqchk_Frq_Mod(2) = "*Frq"
-            PD_qso &= "*Frq"
         Else
             Frqchk_Frq_Mod(2) = ""
         End If
@@ -450,15 +449,17 @@ Partial Friend Class Telnet
             If Len(Trim(PD_cal)) < 1 OrElse Len(Trim(PD_frq)) < 1 Then Exit Sub
 
             '＜＜ 同一スポット（同じコール・周波数(kHz)・時間）は登録しない ＞＞
-            Dim Key As String = "[" & Trim(PD_cal) & "|" & Math.Floor(FrqToKhz(PD_frq)).ToString & "|" & Trim(PD_time) & "]"
-            If InStr(DubleReport, Key) > 0 Then
-                Text_TelnetMSG.Text = LSet(PD_cal, 13) & RSet(PD_frq, 9) & " " & PD_time & " :Dupe" & vbCrLf & Text_TelnetMSG.Text
-                Exit Sub
-            End If
-            DubleReport = Key & Mid(DubleReport, 1, 2000)
+            Dim kHz As Double = Math.Floor(FrqToKhz(PD_frq))
+            For Each r As DataRow In Me.JALVOLINDataSet.TelNet.Select("Dx_Call = '" & Replace(Trim(PD_cal), "'", "''") & "' AND UpTime = '" & Replace(Trim(PD_time), "'", "''") & "'")
+                If Math.Floor(FrqToKhz(r("Frequency").ToString)) = kHz Then
+                    Text_TelnetMSG.Text = LSet(PD_cal, 13) & RSet(PD_frq, 9) & " " & PD_time & " :Dupe" & vbCrLf & Text_TelnetMSG.Text
+                    Exit Sub
+                End If
+            Next
 
-            '＜＜ 過去交信状況 ＞＞
+            '＜＜ 過去交信状況、ＪＡオフバンド注意 ＞＞
             Pkt_Tel_QSOchk(PD_frq, PD_mode, PD_cal)
+            If Frqchk_Frq_Mod(2) = "*Frq" AndAlso InStr(PD_qso, "*Frq") < 1 Then PD_qso &= "*Frq"
 
             Dim Row As JALVOLINDataSet.TelNetRow = Me.JALVOLINDataSet.TelNet.NewTelNetRow()
             Row.addTime = Format(Now, "yy/MM/dd HH:mm:ss.fff")
@@ -504,6 +505,8 @@ Partial Friend Class Telnet
 
     Private Sub PlayWav(ByVal No As Integer)
         Try
+            ' 無いファイルの非同期再生は別スレッドで例外になるため、先に確かめる
+            If Not File.Exists("c:\windows\media\" & Sound(No)) Then Exit Sub
             My.Computer.Audio.Play("c:\windows\media\" & Sound(No), AudioPlayMode.Background)
         Catch ex As Exception
             Debug.WriteLine("Sound(" & No & ") " & ex.Message)
@@ -659,6 +662,8 @@ Partial Friend Class Telnet
         Catch
         End Try
         FormOnOff(8) = ""
+        ' 直接呼ばれた場合（接続チェックからの再起動）は画面も閉じる
+        If e Is Nothing AndAlso Not Me.IsDisposed Then Me.Close()
     End Sub
 
 #End Region
@@ -1041,6 +1046,519 @@ Partial Friend Class Telnet
         Catch ex As Exception
             ErrRight("★　「Ｗ欄コール検索」で次のエラーがありました (TELNET) Call=[" & Kcall & "]" & vbCrLf & "    " & ex.Message)
         End Try
+    End Sub
+
+#End Region
+
+#Region "タブの色"
+
+    ''' <summary>
+    ''' タブの色分け（Load で OwnerDrawFixed）：選択中のタブを色付けする
+    ''' </summary>
+    Private Sub Tab_Telnet_DrawItem(sender As Object, e As DrawItemEventArgs) Handles Tab_Telnet.DrawItem
+        Try
+            Dim Page As TabPage = Tab_Telnet.TabPages(e.Index)
+            Dim Haikei As Color = If(e.Index = Tab_Telnet.SelectedIndex, Color.Gold, Color.LightSteelBlue)
+            Using b As New SolidBrush(Haikei)
+                e.Graphics.FillRectangle(b, e.Bounds)
+            End Using
+            Dim sf As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
+            Using f As New SolidBrush(Color.Black)
+                e.Graphics.DrawString(Page.Text, e.Font, f, RectangleF.op_Implicit(e.Bounds), sf)
+            End Using
+        Catch ex As Exception
+            Debug.WriteLine("Tab_Telnet_DrawItem " & ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "抽出ボタン（バンド・Ｃ/Ｐ/Ｗ・ＪＡ・プリフィックス・コール）"
+
+    Private Sub SiboriOff()
+        If Check_Siborikomi.Checked = True Then
+            Check_Siborikomi.Checked = False
+            Check_Siborikomi.BackColor = Color.Cyan
+        End If
+    End Sub
+
+    Private Sub But_160_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_160.Click
+        Try
+            Txt_Find(" 1.", 16, 3, "", 0, 0, "", 0, 0)
+            If Check_Band.Checked = True Then
+                Radio_16.Checked = True
+                Dim EE As MouseEventArgs = New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 1)
+                Call Radio_16_MouseDown(Nothing, EE)
+            End If
+            SiboriOff()
+        Catch ex As Exception
+            ErrRight("★　「１６０ｍ抽出」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 移動分「/」を除いたホームコールで検索（テルネット：全項目部分一致、業務日誌：部分一致）
+    ''' </summary>
+    Private Sub But_CalIN_Click(sender As Object, e As EventArgs) Handles But_CalIN.Click
+        Dim Kcall As String = UCase(Trim(Main.Text_CAL.Text))
+        Try
+            If Len(Kcall) < 1 AndAlso Main.HAMLOGBindingSource.Current IsNot Nothing Then
+                Kcall = UCase(Trim(CType(Main.HAMLOGBindingSource.Current, DataRowView)("Callsign").ToString))
+            End If
+            If Len(Kcall) < 3 Then
+                Voice("コールサインがありません。")
+                Exit Sub
+            End If
+            Dim Home As String = Kcall
+            If InStr(Home, "/") > 0 Then
+                Dim A As String = Mid(Home, 1, InStr(Home, "/") - 1)
+                Dim B As String = Mid(Home, InStr(Home, "/") + 1)
+                If InStr(B, "/") > 0 Then B = Mid(B, 1, InStr(B, "/") - 1)
+                Home = If(Len(A) >= Len(B), A, B)
+            End If
+            Text_KEN.Text = Home
+            But_CAL.Text = Kcall
+            SiboriOff()
+            Txt_Find_OR(Home, 1, 138, "", 0, 0, "", 0, 0)
+            Text_KEN.BackColor = Color.PaleGreen
+            Main.HAMLOGBindingSource.Filter = "CallSign LIKE '%" & Replace(Home, "'", "''") & "%'"
+        Catch ex As Exception
+            ErrRight("★　「スラッシュを除き検索」で次のエラーがありました (TELNET) Call=[" & Kcall & "]" & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub But_PRE_Click(sender As Object, e As EventArgs) Handles But_PRE.Click
+        Dim Pre As String = Trim(Main.Text_PRE.Text)
+        If Len(Pre) < 1 Then
+            Voice("ワーク欄にプリフィックスがありません。")
+            Exit Sub
+        End If
+        Txt_Find_OR(UCase(Pre), 80, 9, "", 0, 0, "", 0, 0)
+        SiboriOff()
+    End Sub
+
+    Private Sub But_JA_Click(sender As Object, e As EventArgs) Handles But_JA.Click
+        Txt_Find("JA", 120, 2, "", 0, 0, "", 0, 0)
+        SiboriOff()
+    End Sub
+
+    ''' <summary>
+    ''' ＪＡ及びＪＡローカル：ＪＡからのレポートとＪＡ局（プリフィックスＪＡ）のスポット
+    ''' </summary>
+    Private Sub But_JAlocal_Click(sender As Object, e As EventArgs) Handles But_JAlocal.Click
+        Txt_Find_OR("JA", 120, 2, "JA", 80, 9, "Or", 0, 0)
+        SiboriOff()
+    End Sub
+
+    Private Sub But_C_Click(sender As Object, e As EventArgs) Handles But_C.Click
+        Txt_Find_OR("C", 13, 1, "", 0, 0, "", 0, 0)
+        SiboriOff()
+    End Sub
+
+    Private Sub But_P_Click(sender As Object, e As EventArgs) Handles But_P.Click
+        Txt_Find_OR("P", 13, 1, "", 0, 0, "", 0, 0)
+        SiboriOff()
+    End Sub
+
+    Private Sub But_Pall_Click(sender As Object, e As EventArgs) Handles But_Pall.Click
+        Txt_Find_OR("C", 13, 1, "P", 13, 1, "W", 13, 1)
+        SiboriOff()
+    End Sub
+
+    ''' <summary>
+    ''' 表示中の行から、局星取表でその「バンド・モード」が交信済（T/R 等）の行を除く
+    ''' </summary>
+    Private Function PedNewDake(ByVal Dt As String) As String
+        Dim Kekka As New System.Text.StringBuilder
+        Using sr As New StringReader(Dt)
+            Do While sr.Peek() > -1
+                Dim g As String = sr.ReadLine()
+                If Len(Trim(g)) < 1 Then Continue Do
+                Dim FrqKey As String = Trim(Mid(g, 15, 9))
+                PedFrq(FrqKey)
+                Dim Mark As String = " "
+                PedQSOchk(Trim(Mid(g, 30, 11)), FrqKey, Trim(Mid(g, 25, 4)), Mark)
+                If Trim(Mark) = "" Then
+                    If Kekka.Length > 0 Then Kekka.Append(vbCrLf)
+                    Kekka.Append(g)
+                End If
+            Loop
+        End Using
+        Return Kekka.ToString
+    End Function
+
+    ''' <summary>
+    ''' ＣＰＷ局のうちＪＡからのレポート
+    ''' </summary>
+    Private Sub But_CPJ_New_Click(sender As Object, e As EventArgs) Handles But_CPJ_New.Click
+        Try
+            Txt_Find_OR("C", 13, 1, "P", 13, 1, "W", 13, 1)
+            Dim w As New System.Text.StringBuilder
+            Using sr As New StringReader(Text_Indication.Text)
+                Do While sr.Peek() > -1
+                    Dim g As String = sr.ReadLine()
+                    If Mid(g, 120, 2) = "JA" Then
+                        If w.Length > 0 Then w.Append(vbCrLf)
+                        w.Append(g)
+                    End If
+                Loop
+            End Using
+            Text_Indication.Text = w.ToString
+            Text_Indication.Select(0, 0)
+            SiboriOff()
+        Catch ex As Exception
+            ErrRight("★　「ＣＰＷ（ＪＡ）抽出」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' ＣＰＷ星取New：ＣＰＷ局のうち局星取表でその「バンド・モード」が未交信のもの
+    ''' </summary>
+    Private Sub But_CPJ_New1_Click(sender As Object, e As EventArgs) Handles But_CPJ_New1.Click
+        Try
+            Txt_Find_OR("C", 13, 1, "P", 13, 1, "W", 13, 1)
+            Text_Indication.Text = PedNewDake(Text_Indication.Text)
+            Text_Indication.Select(0, 0)
+            SiboriOff()
+        Catch ex As Exception
+            ErrRight("★　「ＣＰＷ星取New抽出」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "送信・他画面・リスト再読込・メモリー確認"
+
+    ''' <summary>
+    ''' 全項目検索欄の内容をテルネット（クラスター）へ送信
+    ''' </summary>
+    Private Sub But_TX_Click(sender As Object, e As EventArgs) Handles But_TX.Click
+        Dim Soushin As String = Trim(Text_KEN.Text)
+        If Len(Soushin) < 1 Then
+            Voice("送信する内容を左の検索欄に記入してください。")
+            Exit Sub
+        End If
+        If objStm Is Nothing OrElse Not objSck.Connected Then
+            Text_TelnetMSG.Text = "★　テルネットに接続されていないため送信できません。 [" & Soushin & "]" & vbCrLf & Text_TelnetMSG.Text
+            Exit Sub
+        End If
+        telnetTXtext = Soushin
+        Telnet_T()
+        Text_TelnetMSG.Text = "☆ ［" & Soushin & "］ をＴＥＬＮＥＴへ送信しました。" & vbCrLf & Text_TelnetMSG.Text
+        telnetTXtext = UsData(0)
+    End Sub
+
+    Private Sub But_Bunseki_Click(sender As Object, e As EventArgs) Handles But_Bunseki.Click
+        Try
+            DXCC_Count.Show()
+            DXCC_Count.Activate()
+        Catch ex As Exception
+            ErrRight("★　「ＤＸＣＣグラフ表示」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub But_Cread_Click(sender As Object, e As EventArgs) Handles But_Cread.Click
+        ClubLog(0) = ""
+        List_Club.Items.Clear()
+        Text_TelnetMSG.Text = "☆　クラブログ登録局を再読込します。" & vbCrLf & Text_TelnetMSG.Text
+        Ent_Club()
+    End Sub
+
+    Private Sub But_Pread_Click(sender As Object, e As EventArgs) Handles But_Pread.Click
+        Text_TelnetMSG.Text = "☆　ペディション局を再読込します。" & vbCrLf & Text_TelnetMSG.Text
+        Ent_PED()
+    End Sub
+
+    Private Sub MemoHyouji(ByVal Midashi As String, ByVal Dt As String)
+        Dim w As String = Trim(Replace(Replace(Dt & "", vbCrLf, " "), vbLf, " "))
+        Do While InStr(w, "  ") > 0
+            w = Replace(w, "  ", " ")
+        Loop
+        If Len(w) < 1 Then w = "（登録なし）"
+        Text_TelnetMSG.Text = "☆　" & Midashi & "のメモリー内容：" & vbCrLf & w & vbCrLf & Text_TelnetMSG.Text
+        Text_TelnetMSG.Select(0, 0)
+    End Sub
+
+    Private Sub But_MemoCulb_Click(sender As Object, e As EventArgs) Handles But_MemoCulb.Click
+        MemoHyouji("クラブログ（Ｃ）", ClubLog(0))
+    End Sub
+
+    Private Sub But_MemoPed_Click(sender As Object, e As EventArgs) Handles But_MemoPed.Click
+        MemoHyouji("ペディションリスト（Ｐ）", ADXO_list)
+    End Sub
+
+    Private Sub But_MemoWon_Click(sender As Object, e As EventArgs) Handles But_MemoWon.Click
+        MemoHyouji("ウォンテッドカントリー（Ｑ）", k_WantedPre)
+        MemoHyouji("ウォンテッド局（Ｗ）", k_Wanted1 & " " & k_Wanted2)
+    End Sub
+
+#End Region
+
+#Region "局星取表（削除・初期化）"
+
+    ''' <summary>
+    ''' 局星取表のカレント行を削除
+    ''' </summary>
+    Private Sub But_MemoToDel_Click(sender As Object, e As EventArgs) Handles But_MemoToDel.Click
+        Try
+            If PedStationBindingSource.Current Is Nothing Then Exit Sub
+            Dim Kcall As String = CType(PedStationBindingSource.Current, DataRowView)("PDcallL").ToString
+            If MessageBox.Show("（ " & Kcall & " ）を局星取表から削除しますか？", "削除確認",
+                               MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then Exit Sub
+            PedStationBindingSource.RemoveCurrent()
+            TelnetAllDbUpdate("局星取表カレント行削除")
+            Label_Count.Text = CStr(PedStationBindingSource.Count)
+            Text_TelnetMSG.Text = "☆　" & Kcall & " を局星取表から削除しました。" & vbCrLf & Text_TelnetMSG.Text
+        Catch ex As Exception
+            ErrRight("★　「局星取表カレント行削除」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 局星取表の交信データ（バンド・モード欄）を全て初期化
+    ''' </summary>
+    Private Sub But_PedDel_Click(sender As Object, e As EventArgs) Handles But_PedDel.Click
+        Try
+            Tab_Telnet.SelectedIndex = 1
+            If MessageBox.Show("局星取表の交信データ（交信済記号）を全て初期化しますか？" & vbCrLf & "（登録局は残ります）", "初期化確認",
+                               MessageBoxButtons.YesNo, MessageBoxIcon.Question) <> DialogResult.Yes Then
+                Voice("中止しました")
+                Exit Sub
+            End If
+            For Each r As DataRow In Me.JALVOLINDataSet.pedStation.Rows
+                If r.RowState = DataRowState.Deleted Then Continue For
+                For i As Integer = 1 To 37
+                    r(i) = " "
+                Next
+            Next
+            TelnetAllDbUpdate("ペディション交信データ初期化")
+            Voice("初期化しました")
+        Catch ex As Exception
+            ErrRight("★　「ペディション交信データ初期化」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "モード変更"
+
+    Private Sub But_MordChange_Click(sender As Object, e As EventArgs) Handles But_MordChange.Click
+        Try
+            If TelNetBindingSource.Current IsNot Nothing Then
+                Dim drv As DataRowView = CType(TelNetBindingSource.Current, DataRowView)
+                Text_DelCall.Text = Trim(drv("Dx_Call").ToString)
+                Text_DelFrq.Text = Trim(drv("Frequency").ToString)
+                Combo_MordChange.Text = Trim(drv("Mode").ToString)
+            End If
+            Group_Mode.Visible = True
+            Group_Mode.BringToFront()
+        Catch ex As Exception
+            ErrRight("★　「モード変更」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    Private Sub But_MordChangeEnd_Click(sender As Object, e As EventArgs) Handles But_MordChangeEnd.Click
+        Group_Mode.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' 同じコール・周波数の取込済データのモードを選択したモードに変更
+    ''' </summary>
+    Private Sub But_MordChangeRun_Click(sender As Object, e As EventArgs) Handles But_MordChangeRun.Click
+        Dim Kensu As Integer = 0
+        Try
+            Dim NewMode As String = Cut(UCase(Trim(Combo_MordChange.Text)), 6)
+            If Len(Trim(Text_DelCall.Text)) < 1 OrElse Len(Trim(NewMode)) < 1 OrElse Combo_MordChange.Text = "モード選択" Then
+                Voice("コールとモードを指定してください")
+                Exit Sub
+            End If
+            For Each r As DataRow In Me.JALVOLINDataSet.TelNet.Rows
+                If r.RowState = DataRowState.Deleted Then Continue For
+                If Trim(r("Dx_Call").ToString) = Trim(Text_DelCall.Text) AndAlso
+                        (Len(Trim(Text_DelFrq.Text)) < 1 OrElse Trim(r("Frequency").ToString) = Trim(Text_DelFrq.Text)) Then
+                    r("Mode") = NewMode
+                    Kensu += 1
+                End If
+            Next
+            TelnetAllDbUpdate("モード変更")
+            FastCopyMemory()
+            If Check_Siborikomi.Checked = False Then Text_Indication.Text = AllTelnetMemory
+            ScopeAdd()
+            Text_TelnetMSG.Text = "☆　" & Text_DelCall.Text & " のモードを " & NewMode & " に変更しました。（" & Kensu & " 件）" & vbCrLf & Text_TelnetMSG.Text
+            Group_Mode.Visible = False
+        Catch ex As Exception
+            ErrRight("★　「モード変更　実行」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+#End Region
+
+#Region "バンドスコープオプション・サウンドチェック・テスト"
+
+    Private Sub But_Option_Click(sender As Object, e As EventArgs) Handles But_Option.Click
+        Group_BandSelect.Visible = Not Group_BandSelect.Visible
+        If Group_BandSelect.Visible Then Group_BandSelect.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' ①～⑨のサウンドを順に鳴らす（ＯＮ・ＯＦＦ設定にかかわらず）
+    ''' </summary>
+    Private Sub But_Sound_chk_Click(sender As Object, e As EventArgs) Handles But_Sound_chk.Click
+        Dim Nai As String = ""
+        For i As Integer = 1 To 9
+            Try
+                Text_TelMsgData("サウンド " & i & " ＝ " & Sound(i), 3000, 30)
+                Application.DoEvents()
+                My.Computer.Audio.Play("c:\windows\media\" & Sound(i), AudioPlayMode.WaitToComplete)
+            Catch ex As Exception
+                Nai &= "　" & i & " ＝ " & Sound(i) & "　（" & ex.Message & "）" & vbCrLf
+            End Try
+        Next
+        If Len(Nai) > 0 Then
+            Text_TelnetMSG.Text = "★　次のサウンドが再生できませんでした。" & vbCrLf & Nai & Text_TelnetMSG.Text
+        Else
+            Text_TelnetMSG.Text = "☆　サウンド①～⑨を確認しました。" & vbCrLf & Text_TelnetMSG.Text
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' テルネット削除テスト用：１０分毎の処理を今すぐ１回実行
+    ''' </summary>
+    Private Sub But_test_Click(sender As Object, e As EventArgs) Handles But_test.Click
+        Timer_TelnetDEL_Tick(Nothing, Nothing)
+    End Sub
+
+#End Region
+
+#Region "ＪＴＤＸ・ＷＳＪＴ－Ｘ ログ"
+
+    Private Shared Function AdifKou(ByVal Name As String, ByVal Dt As String) As String
+        Dim w As String = Trim(Dt)
+        If Len(w) < 1 Then Return ""
+        Return "<" & Name & ":" & Len(w) & ">" & w & " "
+    End Function
+
+    Private Shared Function AdifBand(ByVal Frq As String) As String
+        Dim Key As String = Mid(Trim(Frq), 1, InStr(Trim(Frq), "."))
+        PedFrq(Key)
+        Select Case Key
+            Case "1.8" : Return "160m"
+            Case "3." : Return "80m"
+            Case "5." : Return "60m"
+            Case "7." : Return "40m"
+            Case "10." : Return "30m"
+            Case "14." : Return "20m"
+            Case "18." : Return "17m"
+            Case "21." : Return "15m"
+            Case "24." : Return "12m"
+            Case "28." : Return "10m"
+            Case "50." : Return "6m"
+        End Select
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' 業務日誌のＷＳＪＴ系モードの交信からＡＤＩＦ（JALVOLIN_MainDir\wsjtx_log.adi）を作成
+    ''' </summary>
+    Private Sub But_JtFtData_Click(sender As Object, e As EventArgs) Handles But_JtFtData.Click
+        Dim FileName As String = JALVOLIN_MainDir & "\wsjtx_log.adi"
+        Dim Kensu As Integer = 0
+        Try
+            Dim sb As New System.Text.StringBuilder
+            sb.Append("JALVOLIN ADIF Export" & vbCrLf & "<adif_ver:5>3.1.0" & vbCrLf & "<programid:8>JALVOLIN" & vbCrLf & "<EOH>" & vbCrLf)
+            For Each q As DataRow In Me.JALVOLINDataSet.HAMLOG.Rows
+                If q.RowState = DataRowState.Deleted Then Continue For
+                Dim Mode As String = UCase(Trim(q("Mode").ToString))
+                If Array.IndexOf({"FT8", "FT4", "JT65", "JT9", "Q65", "MSK144", "FST4"}, Mode) < 0 Then Continue For
+                Dim Nichiji As String = Trim(q("DateTime").ToString)
+                Dim Hi As String = Replace(Replace(Mid(Nichiji, 1, 10), "/", ""), "-", "")
+                Dim Ji As String = Replace(Mid(Nichiji, 12, 5), ":", "")
+                Dim Frq As String = Trim(q("FRQ").ToString)
+                Dim MHz As String = Frq
+                If InStr(MHz, ".") > 0 Then MHz = Mid(MHz, 1, InStr(MHz, ".")) & Replace(Mid(MHz, InStr(MHz, ".") + 1), ".", "")
+                sb.Append(AdifKou("call", q("Callsign").ToString) & AdifKou("qso_date", Hi) & AdifKou("time_on", Ji) &
+                          AdifKou("band", AdifBand(Frq)) & AdifKou("freq", MHz) & AdifKou("mode", Mode) &
+                          AdifKou("rst_sent", q("HRS").ToString) & AdifKou("rst_rcvd", q("MRS").ToString) & "<eor>" & vbCrLf)
+                Kensu += 1
+            Next
+            File.WriteAllText(FileName, sb.ToString, System.Text.Encoding.ASCII)
+            Text_TelnetMSG.Text = "☆　[" & FileName & "] を作成しました。（" & Kensu & " 件）" & vbCrLf & Text_TelnetMSG.Text
+        Catch ex As Exception
+            ErrRight("★　「ＪＴＤＸ、ＷＳＪＴ マージログ作成」で次のエラーがありました File=[" & FileName & "]" & vbCrLf & "    " & ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 作成した wsjtx_log.adi を ＪＴＤＸ・ＷＳＪＴ－Ｘ のアドレス（欄に記入のもの）へ上書き
+    ''' </summary>
+    Private Sub But_FTaddress_Click(sender As Object, e As EventArgs) Handles But_FTaddress.Click
+        Dim Moto As String = JALVOLIN_MainDir & "\wsjtx_log.adi"
+        If Not File.Exists(Moto) Then
+            Text_TelMsgData("先に上のボタンで [" & Moto & "] を作成してください。", 8000, 55)
+            Exit Sub
+        End If
+        For Each Saki As String In {Trim(Text_JtdxAddress.Text), Trim(Text_WsjtAddress.Text)}
+            If Len(Saki) < 1 Then Continue For
+            Try
+                File.Copy(Moto, Saki, True)
+                Text_TelnetMSG.Text = "☆　[" & Saki & "] へ書き込みました。" & vbCrLf & Text_TelnetMSG.Text
+            Catch ex As Exception
+                Text_TelnetMSG.Text = "★　[" & Saki & "] へ書き込めませんでした。 " & ex.Message & vbCrLf & Text_TelnetMSG.Text
+            End Try
+        Next
+    End Sub
+
+    Private Shared Function AdifYomu(ByVal Rec As String, ByVal Name As String) As String
+        Dim m As System.Text.RegularExpressions.Match = System.Text.RegularExpressions.Regex.Match(Rec, "<" & Name & ":(\d+)(:[^>]*)?>", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+        If Not m.Success Then Return ""
+        Dim n As Integer = CInt(m.Groups(1).Value)
+        Dim p As Integer = m.Index + m.Length
+        If p + n > Rec.Length Then n = Rec.Length - p
+        Return Trim(Rec.Substring(p, n))
+    End Function
+
+    ''' <summary>
+    ''' ＪＴＤＸ・ＷＳＪＴ－Ｘ のログ（wsjtx_log.adi）で業務日誌に未登録の交信をメッセージ欄へ表示
+    ''' </summary>
+    Private Sub But_FT8tourokuCHK_Click(sender As Object, e As EventArgs) Handles But_FT8tourokuCHK.Click
+        Dim Mitouroku As New System.Text.StringBuilder
+        Dim Kensu As Integer = 0
+        For Each Saki As String In {Trim(Text_JtdxAddress.Text), Trim(Text_WsjtAddress.Text)}
+            If Len(Saki) < 1 OrElse Not File.Exists(Saki) Then Continue For
+            Try
+                Dim Dt As String = File.ReadAllText(Saki)
+                Dim Rec() As String = System.Text.RegularExpressions.Regex.Split(Dt, "<eor>", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+                For Each r As String In Rec
+                    Dim Kcall As String = AdifYomu(r, "call")
+                    Dim Hi As String = AdifYomu(r, "qso_date")
+                    If Len(Kcall) < 3 OrElse Len(Hi) < 8 Then Continue For
+                    Dim Nichi As String = Mid(Hi, 1, 4) & "/" & Mid(Hi, 5, 2) & "/" & Mid(Hi, 7, 2)
+                    Dim Ari() As DataRow = Me.JALVOLINDataSet.HAMLOG.Select("Callsign = '" & Replace(UCase(Kcall), "'", "''") & "' AND DateTime LIKE '" & Nichi & "%'")
+                    If Ari.Length = 0 Then
+                        Mitouroku.Append("　" & LSet(UCase(Kcall), 13) & Nichi & " " & AdifYomu(r, "time_on") & " " & AdifYomu(r, "band") & " " & AdifYomu(r, "mode") & vbCrLf)
+                        Kensu += 1
+                    End If
+                Next
+            Catch ex As Exception
+                Text_TelnetMSG.Text = "★　[" & Saki & "] を読めませんでした。 " & ex.Message & vbCrLf & Text_TelnetMSG.Text
+            End Try
+        Next
+        Text_TelnetMSG.Text = "☆　ＪＴＤＸ・ＷＳＪＴ－Ｘ ログの業務日誌未登録 ＝ " & Kensu & " 件" & vbCrLf & Mitouroku.ToString & Text_TelnetMSG.Text
+    End Sub
+
+    ''' <summary>
+    ''' ＪＴＤＸとＷＳＪＴ－Ｘのデータ共有方法の説明
+    ''' </summary>
+    Private Sub But_Merge_Click(sender As Object, e As EventArgs) Handles But_Merge.Click
+        Tbox.Msg1("ＪＴＤＸとＷＳＪＴ－Ｘのデータ共有方法" & vbCrLf & vbCrLf &
+                  "①　「ＪＴＤＸ、ＷＳＪＴ マージ ログデータ」ボタンで、業務日誌のＦＴ８等の交信から" & vbCrLf &
+                  "　　［" & JALVOLIN_MainDir & "\wsjtx_log.adi］を作成します。" & vbCrLf & vbCrLf &
+                  "②　ＪＴＤＸ・ＷＳＪＴ－Ｘの［ﾌｧｲﾙ］⇒［ログディレクトリーを開く］で［wsjtx_log.adi］のパスをコピーし、" & vbCrLf &
+                  "　　それぞれのアドレス欄に貼り付けます。" & vbCrLf & vbCrLf &
+                  "③　「上記作成ＤＴ ＆ アドレスを登録」ボタンで、①のファイルを②の各アドレスへ上書きします。" & vbCrLf &
+                  "　　（ＪＴＤＸ・ＷＳＪＴ－Ｘは終了してから実施してください。）" & vbCrLf & vbCrLf &
+                  "★★★　アドレスには要注意　★★★" & vbCrLf &
+                  "　間違ったアドレスに上書きすると元に戻せません。")
     End Sub
 
 #End Region

@@ -1,7 +1,7 @@
 Partial Class Telnet
     Inherits System.Windows.Forms.Form
 
-    Private Sub TelNetDataGridView_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub TelNetDataGridView_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles TelNetDataGridView.MouseDown
         Select Case e.Button
             ' The middle button and the second extra mouse button both open the help text.
             Case MouseButtons.Middle, MouseButtons.XButton2
@@ -56,7 +56,7 @@ Partial Class Telnet
 
         End Select
     End Sub
-    Private Sub TelNetDataGridView_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub TelNetDataGridView_MouseLeave(sender As Object, e As System.EventArgs) Handles TelNetDataGridView.MouseLeave
         ' Clears the hint text when the pointer leaves the grid.
         Text_TelMsgData("", 1, 0)
     End Sub
@@ -88,12 +88,12 @@ Partial Class Telnet
         TelnetAllDbUpdate("テルネット　データ　ヌル補正（スペースへ変換）")
     End Sub
 
-    Private Sub TelNetDataGridView_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TelNetDataGridView_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles TelNetDataGridView.MouseEnter
         Text_TelMsgData("ＮＷから取込のデータを表示します。" & vbCrLf &
                          "非表示となるデータ（メッセージ欄に表示：ＶＵ周波数、デュープ、メッセージ文）" & vbCrLf &
                          "［モードはファジー（メッセージ内容からＡＩ判定のため）］　（進むボタン＝詳細表示）", 4000, 55)
     End Sub
-    Private Sub TelNetDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub TelNetDataGridView_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles TelNetDataGridView.CellClick
         Dim KEN_Text As String = ""
         Dim i As Integer, j As Integer
         Dim datx As String = ""

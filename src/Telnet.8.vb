@@ -341,7 +341,7 @@ Partial Class Telnet
         End Select
     End Sub
 
-    Private Sub Combo_EnyMODE_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub Combo_EnyMODE_MouseDown(sender As Object, e As MouseEventArgs) Handles Combo_EnyMODE.MouseDown
         Select Case e.Button
             Case System.Windows.Forms.MouseButtons.Middle, System.Windows.Forms.MouseButtons.XButton2
                 Tbox.Msg1(vbCrLf & "選択したモードと同一の局を抽出" & vbCrLf & vbCrLf & "テルネット取込済の全データから選択したモードを抽出します。" & vbCrLf & vbCrLf & "注意" & vbCrLf & "モード欄は４バイトしかありませんので「PSK31」、「PSK125」、等での検索は、メッセージ欄からのみの検索となります。" & vbCrLf & "また、モード欄のデジタルモードは「ＰＳＫ、ＲＴＴＹ」のみの登録となっていますのでその他のモードはメッセージ欄からのみの検索となります。" & vbCrLf)
@@ -349,16 +349,16 @@ Partial Class Telnet
                 Exit Sub
         End Select
     End Sub
-    Private Sub Combo_EnyMODE_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub Combo_EnyMODE_MouseEnter(sender As Object, e As EventArgs) Handles Combo_EnyMODE.MouseEnter
         Combo_EnyMODE.BackColor = Color.Pink
         Text_TelMsgData("モードを選択し絞り込み表示をします。", 50000, 55)
     End Sub
-    Private Sub Combo_EnyMODE_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub Combo_EnyMODE_MouseLeave(sender As Object, e As EventArgs) Handles Combo_EnyMODE.MouseLeave
         Combo_EnyMODE.BackColor = Color.PeachPuff
         Text_TelMsgData("", 1, 0)
     End Sub
 
-    Private Sub Combo_EnyMODE_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub Combo_EnyMODE_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_EnyMODE.SelectedIndexChanged
         Try
             ' DIG is matched only through the first field range. Any other mode is also matched
             ' against the second range, joined by "Or".

@@ -76,7 +76,7 @@ Partial Friend Class Telnet
             Call ErrRight("★　「コール別　リストクリック」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
         End Try
     End Sub
-    Private Sub List_Wonted_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub List_Wonted_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles List_Wonted.MouseDown
         Select Case e.Button
             Case Windows.Forms.MouseButtons.XButton2, Windows.Forms.MouseButtons.Middle
                 Tbox.Msg1("ウォンテット欄への登録局が表示されています。" & vbCrLf & vbCrLf & _
@@ -86,7 +86,7 @@ Partial Friend Class Telnet
                            "マニアル　Ｐ－１１（ペディション局リスト表示）")
         End Select
     End Sub
-    Private Sub List_Wonted_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub List_Wonted_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles List_Wonted.SelectedIndexChanged
         Try
             Main.Text_CAL.Text = Trim(List_Wonted.SelectedItem.ToString)
             Main.Junbi_Work_CLS()
@@ -119,7 +119,7 @@ Partial Friend Class Telnet
             Call ErrRight("★　「ウォンテット　リストクリック」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
         End Try
     End Sub
-    Private Sub But_ONOFF_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub But_ONOFF_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_ONOFF.Click
         Try
             ' The toggle state lives only in the button caption. Changing either caption string
             ' without changing the other breaks the toggle.

@@ -2,6 +2,7 @@ Imports System.IO
 Imports System.Linq
 Imports JALVOLIN.JALVOLINDataSetTableAdapters
 
+<Collection("Program")>
 Public Class DataLayerTests
 
     Private Shared Function Call_(ta As Object, name As String, args As Object()) As Integer

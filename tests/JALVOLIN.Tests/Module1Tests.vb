@@ -1,5 +1,6 @@
 Imports JALVOLIN.Module1
 
+<Collection("Program")>
 Public Class Module1Tests
 
     <Fact>

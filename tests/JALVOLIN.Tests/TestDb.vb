@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Linq
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -11,7 +12,7 @@ Friend Module TestDb
     Friend Function NewMainDir() As String
         Dim dir = Path.Combine(Path.GetTempPath(), "jalvolin-test-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "JALVOLIN.sql"), Path.Combine(dir, "JALVOLIN.sql"))
+        File.Copy(Path.Combine(Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly().Location), "JALVOLIN.sql"), Path.Combine(dir, "JALVOLIN.sql"))
         JALVOLIN.Module1.JALVOLIN_MainDir = dir
         Return dir
     End Function
@@ -28,3 +29,45 @@ Friend Module TestDb
     End Function
 
 End Module
+
+''' <summary>
+''' 利用者と同じ順で起動する：DormeLio を開き、「開始」で Main を開く（DX クラスタには接続しない）。
+''' </summary>
+Friend Module TestProgram
+
+    Private started As Boolean
+
+    Friend Function Forms() As JALVOLIN.My.MyProject.MyForms
+        Return JALVOLIN.My.MyProject.Forms
+    End Function
+
+    Friend Sub StartProgram()
+        UseProgramDir()
+        If started Then Return
+        started = True
+        JALVOLIN.Module1.KanEdit("非接続", "Tel_SetHP", "1", "")
+        Forms.DormeLio.Show()
+        Forms.DormeLio.But_Start.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+End Module
+
+''' <summary>
+''' 全テストの後にフォームを破棄する（Mono は終了時のファイナライザでツールバーの文字欄を壊すため）。
+''' </summary>
+Public Class ProgramFixture
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+
+End Class
+
+<CollectionDefinition("Program")>
+Public Class ProgramCollection
+    Implements ICollectionFixture(Of ProgramFixture)
+End Class
