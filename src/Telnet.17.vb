@@ -385,21 +385,24 @@ Partial Friend Class Telnet
     End Sub
 
     ''' <summary>
-    ''' マネジャー情報（PK_QSL：DX_NAME、Manager、UP_NAME）を登録しメッセージ欄へ表示
+    ''' マネジャー情報（PK_QSL：DX_NAME、Manager、UP_NAME）をＤＢへ登録しメッセージ欄へ表示
     ''' </summary>
     Private Sub QSLManager_up(ByVal DxCall As String, ByVal Manager As String, ByVal UpCall As String)
         Try
             Dim tb As DataTable = Me.JALVOLINDataSet.PK_QSL
+            Dim Adapter As New JALVOLINDataSetTableAdapters.PK_QSLTableAdapter()
+            If tb.Rows.Count = 0 Then Adapter.Fill(Me.JALVOLINDataSet.PK_QSL)
             Dim Ari() As DataRow = tb.Select("DX_NAME = '" & Replace(Trim(DxCall), "'", "''") & "' AND Manager = '" & Replace(Manager, "'", "''") & "'")
             If Ari.Length > 0 Then Exit Sub
             Dim r As DataRow = tb.NewRow()
             r("DATE_TIME") = Format(Now, "yyyy/MM/dd HH:mm")
-            r("DX_NAME") = Trim(DxCall)
-            r("Manager") = Manager
-            r("UP_NAME") = Trim(UpCall)
+            r("DX_NAME") = Cut(Trim(DxCall), 15)
+            r("Manager") = Cut(Manager, 37)
+            r("UP_NAME") = Cut(Trim(UpCall), 15)
             r("YOBI1") = " "
             r("FirstDate") = Format(Now, "yyyy/MM/dd")
             tb.Rows.Add(r)
+            Adapter.Update(r)
             Text_TelnetMSG.Text = "☆　ＱＳＬマネジャー　" & Trim(DxCall) & " ⇒ " & Manager & "（" & Trim(UpCall) & "）" & vbCrLf & Text_TelnetMSG.Text
         Catch ex As Exception
             ErrRight("★　「ＱＳＬマネジャー登録」で次のエラーがありました　Call=[" & DxCall & "] Manager=[" & Manager & "]" & vbCrLf & "    " & ex.Message)
