@@ -34,7 +34,7 @@ Partial Public Class DXCC_Count
 
     End Sub
 
-    Private Sub Radio_R_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub Radio_R_CheckedChanged(sender As Object, e As EventArgs) Handles Radio_R.CheckedChanged
         ' Zone totals are recomputed whenever the selection changes.
         ZoneSouGouKei()
     End Sub

@@ -1,7 +1,7 @@
 Partial Public Class DXCC_Count
     Inherits System.Windows.Forms.Form
 
-    Private Sub But_Count_Click(sender As Object, e As EventArgs)
+    Private Sub But_Count_Click(sender As Object, e As EventArgs) Handles But_Count.Click
         Dim I As Integer
 
         Text_PicData.Text = Main.HAMLOGBindingSource.Count.ToString    '.Positionでは０開始の為１少ない

@@ -30,7 +30,7 @@ Partial Friend Class DormeLio
     End Sub
 
     '開始：ログ画面（Main）を開く。この画面はアプリケーションのメインフォームなので閉じない
-    Private Sub But_Start_Click(sender As Object, e As EventArgs) Handles But_Start.Click
+    Friend Sub But_Start_Click(sender As Object, e As EventArgs) Handles But_Start.Click
         Try
             Main.Show()
             Main.Activate()
@@ -40,7 +40,7 @@ Partial Friend Class DormeLio
     End Sub
 
     '終了：メインフォームを閉じてプログラムを終える
-    Private Sub But_End_Click(sender As Object, e As EventArgs) Handles But_End.Click
+    Friend Sub But_End_Click(sender As Object, e As EventArgs) Handles But_End.Click
         Me.Close()
     End Sub
 
@@ -56,7 +56,7 @@ Partial Friend Class DormeLio
             Group_Kankyou.Dock = DockStyle.Fill
             Group_Kankyou.Visible = True
             Me.Show()
-            Me.WindowState = FormWindowState.Maximized
+            Me.Bounds = Screen.FromControl(Me).WorkingArea
             Me.Activate()
             KankyouDataGridView.Focus()
         Catch ex As Exception
@@ -65,7 +65,7 @@ Partial Friend Class DormeLio
     End Sub
 
     '項目名の検索（Enter で抽出）
-    Private Sub Text_KanKen_KeyDown(sender As Object, e As KeyEventArgs) Handles Text_KanKen.KeyDown
+    Friend Sub Text_KanKen_KeyDown(sender As Object, e As KeyEventArgs) Handles Text_KanKen.KeyDown
         If e.KeyCode <> Keys.Enter Then Exit Sub
         e.SuppressKeyPress = True
         Try
@@ -80,7 +80,7 @@ Partial Friend Class DormeLio
     End Sub
 
     '分類（Yobi）で抽出
-    Private Sub Combo_Bunrui_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Bunrui.SelectedIndexChanged
+    Friend Sub Combo_Bunrui_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Combo_Bunrui.SelectedIndexChanged
         Try
             If Combo_Bunrui.SelectedIndex < 0 Then Exit Sub
             KankyouBindingSource.RemoveFilter()
@@ -91,7 +91,7 @@ Partial Friend Class DormeLio
     End Sub
 
     'リフレッシュ（Esc）：抽出を解除し、データベースから読み直す
-    Private Sub But_KankyouRefresh_Click(sender As Object, e As EventArgs) Handles But_KankyouRefresh.Click
+    Friend Sub But_KankyouRefresh_Click(sender As Object, e As EventArgs) Handles But_KankyouRefresh.Click
         Try
             KankyouBindingSource.RemoveFilter()
             Me.KankyouTableAdapter.Fill(Me.JALVOLINDataSet.Kankyou)
@@ -100,7 +100,7 @@ Partial Friend Class DormeLio
         End Try
     End Sub
 
-    Private Sub DormeLio_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
+    Friend Sub DormeLio_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
         If e.KeyCode = Keys.Escape AndAlso Group_Kankyou.Visible Then
             e.Handled = True
             But_KankyouRefresh_Click(Nothing, Nothing)
@@ -108,9 +108,10 @@ Partial Friend Class DormeLio
     End Sub
 
     '終了：修正をデータベースへ書き込み、開始画面へ戻る
-    Private Sub But_KankyouEnd_Click(sender As Object, e As EventArgs) Handles But_KankyouEnd.Click
+    Friend Sub But_KankyouEnd_Click(sender As Object, e As EventArgs) Handles But_KankyouEnd.Click
         Try
             Me.Validate()
+            KankyouDataGridView.EndEdit()
             KankyouBindingSource.EndEdit()
             Me.KankyouTableAdapter.Update(Me.JALVOLINDataSet.Kankyou)
             KankyouBindingSource.RemoveFilter()
@@ -121,7 +122,8 @@ Partial Friend Class DormeLio
 
             Group_Kankyou.Visible = False
             Group_Kankyou.Dock = DockStyle.None
-            Me.WindowState = FormWindowState.Normal
+            Me.ClientSize = New Size(Group_Kaishi.Width + 6, Group_Kaishi.Height + 6)
+            Group_Kaishi.Location = New Point(3, 3)
             Group_Kaishi.Visible = True
         Catch ex As Exception
             ErrRight("★　「環境設定　書き込み」で次のエラーがありました。 " & vbCrLf & "    " & ex.Message)

@@ -164,7 +164,8 @@ Partial Friend Class FT8
         Dim CaretPosition As Integer = Text_DispData.SelectionStart + Text_DispData.SelectionLength
         ' The line number is 1-based here. LineT is the index of the first character of that line.
         Dim LineNo As Integer = Text_DispData.GetLineFromCharIndex(CaretPosition) + 1
-        Dim LineT As Integer = Text_DispData.GetFirstCharIndexFromLine(LineNo - 1)
+        ' 行頭は文字から求める（Mono の GetLineFromCharIndex は行を１から数えるため）
+        Dim LineT As Integer = InStrRev(Mid(Text_DispData.Text, 1, CaretPosition), vbLf)
         Dim strSel As String = ""
         Dim strKCall As String = ""
         Dim strAll As String = ""

@@ -7,7 +7,7 @@ Public Class FreeBox
     Private Sub But_Touroku_Click(sender As Object, e As EventArgs) Handles But_Touroku.Click
         Try
             ' 記号を除去
-            Regex.Replace(Text_Data.Text & " ", "[^a-zA-Z0-9\s]", "")
+            Text_Data.Text = Regex.Replace(Text_Data.Text, "[^a-zA-Z0-9\s]", "")
 
             ' Joins all lines into one and adds a trailing space, so the length check below counts
             ' that space too.
@@ -40,6 +40,9 @@ Public Class FreeBox
         Catch ex As Exception
             MsgBox("登録ボタンクリック中にエラーが発生しました: " & ex.Message)
         End Try
+    End Sub
+    Private Sub But_Exit_Click(sender As Object, e As EventArgs) Handles But_Exit.Click
+        Me.Close()
     End Sub
     ''' <summary>
     ''' Keeps the first copy of each word in its original order. Matching is case-sensitive, and

@@ -129,6 +129,8 @@ Public Class GLMAP
                 MsgBox("登録するデータがBGALOG内にありません。")
                 Exit Sub
             End If
+            ' GL_QSO.TXT が無い場合は新規作成（NEW）になります。
+            Dim job As String = "NEW"
             If File.Exists(GLFile) = True Then
                 Dim rMsg As DialogResult = MessageBox.Show(
                     "[" & GLFile & "] は既に存在します。
@@ -142,20 +144,17 @@ Public Class GLMAP
 ●　全交信データを基に新規に再作成してから実施（正確）
 　　　　＝＞　いいえ
 ", "作業実施確認", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                Dim job As String
-                If rMsg <> DialogResult.Yes Then
-                    File.Delete(GLFile)
-                    Voice("再構築のため、ファイルを削除しました")
-                    Using sw =
-                    New StreamWriter(GLFile, False, GetEncoding("shift_jis"))
-                        sw.WriteLine("このファイルは交信データの内、ＮＥＷグリッドのみを登録しその内容を保存するための物です。" & vbCrLf & "このデータを基に交信場所を赤い丸で表示します。" & vbCrLf)
-                    End Using
-                    job = "NEW"
-                Else
-                    job = "OLD"
-                End If
-                NewGL_Picup(job)
+                If rMsg = DialogResult.Yes Then job = "OLD"
             End If
+            If job = "NEW" Then
+                File.Delete(GLFile)
+                Voice("再構築のため、ファイルを削除しました")
+                Using sw =
+                New StreamWriter(GLFile, False, GetEncoding("shift_jis"))
+                    sw.WriteLine("このファイルは交信データの内、ＮＥＷグリッドのみを登録しその内容を保存するための物です。" & vbCrLf & "このデータを基に交信場所を赤い丸で表示します。" & vbCrLf)
+                End Using
+            End If
+            NewGL_Picup(job)
             JobOnOff = ""
         Catch ex As Exception
             ErrRight("★　「ＱＳＯ　リスト処理」で次のエラーがありました。 " & vbCrLf & "    " & ex.Message)
@@ -502,10 +501,14 @@ Public Class GLMAP
     End Sub
 
     Private Sub But_Manual_Click(sender As Object, e As EventArgs) Handles But_Manual.Click
-        Using p As New Process
-            p.StartInfo.FileName = "https://manual.example/docs/地図マニアル.pdf"
-            p.Start()
-        End Using
+        Try
+            Using p As New Process
+                p.StartInfo.FileName = "https://manual.example/docs/地図マニアル.pdf"
+                p.Start()
+            End Using
+        Catch ex As Exception
+            ErrRight("★　「ＧＬ地図　マニアル表示」で次のエラーがありました。 " & vbCrLf & "    " & ex.Message)
+        End Try
     End Sub
 
     Private Sub Text_MSG_MouseDown(sender As Object, e As MouseEventArgs) Handles Text_MSG.MouseDown

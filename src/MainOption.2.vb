@@ -377,11 +377,11 @@ Partial Public Class MainOption
     End Sub
 
     ''' <summary>
-    ''' Option_Load has no Handles clause, so it runs only where it is wired up elsewhere. It loads
+    ''' Option_Load runs on the form's Load event. It loads
     ''' the station table, shows the guidance for the current tab, moves to tab 14, restores the
     ''' saved position and marks the window open.
     ''' </summary>
-    Friend Sub Option_Load(sender As System.Object, e As System.EventArgs)
+    Friend Sub Option_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The shared flag is set here and again on every tab change, and is cleared only in
         ' Option_FormClosing.
         KyouyuDT(0) = "1"
@@ -449,7 +449,7 @@ Partial Public Class MainOption
     ''' both are cleared here, mirroring what Option_Load sets. The form is only hidden, so the same
     ''' instance and its loaded HAMCAN table stay in memory for the next opening.
     ''' </summary>
-    Friend Sub Option_FormClosing(sender As System.Object, e As System.EventArgs)
+    Friend Sub Option_FormClosing(sender As System.Object, e As System.EventArgs) Handles Me.FormClosing
         KyouyuDT(0) = ""
         FormOnOff(13) = ""
         Me.Hide()

@@ -396,12 +396,12 @@ Partial Public Class MainOption
             For i = 0 To intmax
                 Tbox.P_Bar.Value = i
                 Dt_GL = Main.HAMLOGDataGridView(22, i).Value.ToString        'GL の内容
-                ' And binds tighter than Or. This is true for a 6-character value of two capitals,
-                ' two digits and two letters, a 4-character value of two capitals and two digits,
-                ' or a single space.
-                If Len(Dt_GL) = 6 And System.Text.RegularExpressions.Regex.IsMatch(Dt_GL, "[A-Z]{2}\d\d[a-zA-Z]{2}") _
+                ' And binds tighter than Or. The inner test is true for a 6-character value of two
+                ' capitals, two digits and two letters, a 4-character value of two capitals and two
+                ' digits, or a single space; only the other values are handled below.
+                If Not (Len(Dt_GL) = 6 And System.Text.RegularExpressions.Regex.IsMatch(Dt_GL, "[A-Z]{2}\d\d[a-zA-Z]{2}") _
                 Or Len(Dt_GL) = 4 And (System.Text.RegularExpressions.Regex.IsMatch(Dt_GL, "[A-Z]{2}\d\d")) _
-                Or Dt_GL = " " Then
+                Or Dt_GL = " ") Then
                     '不正データではなく、（無し）でもない場合
                     If Dt_GL = "?" Then Continue For
                     ' Each cleared cell is saved at once, so there is one database write per

@@ -2,7 +2,7 @@ Partial Public Class MainOption
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' メイン画面の各項目表示の幅を読込：Text_Wn にメイン画面（HAMLOG 表）の n 列目の幅を表示します。
+    ''' メイン画面の各項目表示の幅を読込：Text_Wn にメイン画面（HAMLOG 表）の n 列目の幅を、Text_Fn にその項目名を表示します。
     ''' 非表示の列は「0」（このタブの説明のとおり 0 は非表示）。Tab_Option_Selected から Nothing, Nothing で呼ばれます。
     ''' </summary>
     Private Sub But_KanRead_Click(sender As Object, e As EventArgs) Handles But_KanRead.Click
@@ -15,6 +15,7 @@ Partial Public Class MainOption
                 If Tw(I) IsNot Nothing AndAlso I + 1 < Main.HAMLOGDataGridView.Columns.Count Then
                     Dim Col As DataGridViewColumn = Main.HAMLOGDataGridView.Columns(I + 1)
                     Tw(I).Text = If(Col.Visible, Col.Width, 0).ToString
+                    Dim Tf() As Control = Me.Controls.Find("Text_F" & (I + 1), True) : If Tf.Length > 0 Then Tf(0).Text = Col.HeaderText
                 End If
             Next
         Catch ex As Exception

@@ -68,7 +68,7 @@ Partial Public Class MainOption
         Dim RecCNT As Long = 0
         Dim Recflug As Long = 0
         ' Both tags must appear somewhere in the text, or nothing is imported.
-        If InStr(Text_OptionMSG.Text, "<CALL:") < 1 Or InStr(Text_OptionMSG.Text, "<EOR>") < 1 Then
+        If InStr(UCase(Text_OptionMSG.Text), "<CALL:") < 1 Or InStr(UCase(Text_OptionMSG.Text), "<EOR>") < 1 Then
             MsgBox("正しくファイルが抽出されていませんので中止します。" & vbCrLf & _
     "「ＡＤＩＦ」である必要があります。")
 

@@ -7,7 +7,7 @@ Partial Friend Class PRINT
 
     '******************************************************************************************************************************
 
-    Private Sub TabControl1_Selected(sender As Object, e As System.Windows.Forms.TabControlEventArgs)
+    Private Sub TabControl1_Selected(sender As Object, e As System.Windows.Forms.TabControlEventArgs) Handles TabControl1.Selected
 
         '******* タブが変更された場合のテーブルアダプターの変更
 
@@ -81,7 +81,7 @@ Partial Friend Class PRINT
 
     End Sub
 
-    Private Sub But_KEN1_Click()
+    Private Sub But_KEN1_Click() Handles But_KEN1.Click
         '*************** ①  呼出名で検索
 
         Try
@@ -122,7 +122,7 @@ Partial Friend Class PRINT
 
     End Sub
 
-    Private Sub But_KEN2_Click()
+    Private Sub But_KEN2_Click() Handles But_KEN2.Click
         '*************** ②  ＯＰＥＲＡＴＯＲで検索
 
         Try

@@ -5,7 +5,7 @@ Partial Friend Class PRINT
     '----------------------------------------------------------------------------------------------------
 
     '----------------------------------------------------------------------------------------------------
-    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument2_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument2.PrintPage
         ' Draws the whole card back on one page, in millimetres from the origin in
         ' TextBox2/TextBox3. j gathers a step marker at each stage, so the error text shows the
         ' last stage reached: " 0 1 2 3 4" means the failure came after stage 4.

@@ -28,7 +28,7 @@ Partial Friend Class PRINT
     ''' Prints the current grid row on one postcard. Layouts 1, 3 and 4 use PrintDocument2; layouts
     ''' 2 and 5 use PrintDocument3. sender and e are not read, so passing Nothing is fine.
     ''' </summary>
-    Private Sub But_PRINT2_Click(sender As Object, e As EventArgs) '表示中のデータの印刷
+    Private Sub But_PRINT2_Click(sender As Object, e As EventArgs) Handles But_PRINT2.Click '表示中のデータの印刷
         Try
             If Radio_Form1.Checked = False And Radio_Form2.Checked = False And Radio_Form3.Checked = False And Radio_Form4.Checked = False And Radio_Form5.Checked = False Then
                 Voice("最初に用紙を選択してください")

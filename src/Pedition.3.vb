@@ -55,7 +55,7 @@ Partial Public Class Pedition
             '1
             If Trim(Telnet.PedStationDataGridView(1, jj).Value.ToString) > "" Then
                 QSOcoun = QSOcoun + 1
-                T19P.Text = Telnet.PedStationDataGridView(2, jj).Value.ToString
+                T19C.Text = Telnet.PedStationDataGridView(1, jj).Value.ToString
             End If
             If Trim(Telnet.PedStationDataGridView(2, jj).Value.ToString) > "" Then
                 QSOcoun = QSOcoun + 1

@@ -17,6 +17,15 @@ Public Class QSL_card
     '--------------------------------------------------------------------------------------
     Private Sub QSLCARD_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
+            ' 環境設定 PhotoDrive（例 "C:\"）から：(0)ドライブ、(1)カード「QSLCARD\」、(2)「QSLCARD\TEMP\」、(3)ＪＣＣ「QSLCARD\JCC\」（無ければ(1)）。
+            ' 作成されていないフォルダーは Nothing のまま（下の案内になります）。ファイル名との比較は大文字で行います。
+            KanRead("PhotoDrive")
+            Dim Sep As String = IO.Path.DirectorySeparatorChar
+            QslPath(0) = Trim(KanReDt)
+            If QslPath(0) <> "" AndAlso Not QslPath(0).EndsWith(Sep) Then QslPath(0) &= Sep
+            QslPath(1) = If(QslPath(0) <> "" AndAlso IO.Directory.Exists(QslPath(0) & "QSLCARD"), QslPath(0) & "QSLCARD" & Sep, Nothing)
+            QslPath(2) = If(QslPath(1) <> "" AndAlso IO.Directory.Exists(QslPath(1) & "TEMP"), QslPath(1) & "TEMP" & Sep, Nothing)
+            QslPath(3) = If(QslPath(1) <> "" AndAlso IO.Directory.Exists(QslPath(1) & "JCC"), QslPath(1) & "JCC" & Sep, QslPath(1))
             ' Only a notice; loading continues.
             If QslPath(0) = Nothing Then Tbox.Msg1("Photoを未使用に設定されています。" & vbCrLf & "使用する場合は環境設定の「02040070 PhotoDrive」を設定してください。" & vbCrLf & "表示される画像のマニアルを確認ください。")
             ' Without the card folder the form stops here, before the combos are filled and before
@@ -101,7 +110,7 @@ Public Class QSL_card
                 ' plus a trailing space so the callsign cut below always finds a space. "CALL_P
                 ' 291F AS-007F.jpg" gives "CALL/P 291F AS-007F " and the callsign "CALL/P".
                 DXCC_JCC_IOTA = UCase(FilStr)
-                DXCC_JCC_IOTA = Replace(DXCC_JCC_IOTA, QslPath(1), "")
+                DXCC_JCC_IOTA = Replace(DXCC_JCC_IOTA, UCase(QslPath(1)), "")
                 DXCC_JCC_IOTA = Replace(DXCC_JCC_IOTA, ".JPG", "")
                 DXCC_JCC_IOTA = Trim(Replace(DXCC_JCC_IOTA, "_", "/")) & " "
                 DXCC_JCC_IOTA = Trim(Replace(DXCC_JCC_IOTA, "_", "/")) & " "
@@ -346,7 +355,7 @@ Public Class QSL_card
                 Dim c As String() = System.IO.Directory.GetFiles(QslPath(1), "*.jpg")
                 For Each HenData As String In c
                     QslFile = UCase(HenData)
-                    QslFile = Replace(QslFile, QslPath(1), "")
+                    QslFile = Replace(QslFile, UCase(QslPath(1)), "")
                     QslFile = Replace(QslFile, ".JPG", "")
                     If InStr(QslFile, " " & KenData & "F") > 0 OrElse InStr(QslFile, " " & KenData & "-F") > 0 Then
                         i += 1
@@ -359,7 +368,7 @@ Public Class QSL_card
                 Dim c As String() = System.IO.Directory.GetFiles(QslPath(1), "*.jpg")
                 For Each HenData As String In c
                     QslFile = UCase(HenData)
-                    QslFile = Replace(QslFile, QslPath(1), "")
+                    QslFile = Replace(QslFile, UCase(QslPath(1)), "")
                     QslFile = Replace(QslFile, ".JPG", "")
                     If InStr(QslFile, KenData) > 0 Then
                         i += 1
@@ -372,7 +381,7 @@ Public Class QSL_card
                 Dim c As String() = System.IO.Directory.GetFiles(QslPath(3), "*.jpg")
                 For Each HenData As String In c
                     QslFile = UCase(HenData)
-                    QslFile = Replace(QslFile, QslPath(1), "")
+                    QslFile = Replace(QslFile, UCase(QslPath(1)), "")
                     QslFile = Replace(QslFile, ".JPG", "")
                     If InStr(QslFile, " " & KenData) > 0 Then
                         i += 1
@@ -383,7 +392,7 @@ Public Class QSL_card
                 Dim c As String() = System.IO.Directory.GetFiles(QslPath(1), "*.jpg")
                 For Each HenData As String In c
                     QslFile = UCase(HenData)
-                    QslFile = Replace(QslFile, QslPath(1), "")
+                    QslFile = Replace(QslFile, UCase(QslPath(1)), "")
                     QslFile = Replace(QslFile, ".JPG", "")
                     ' Only this branch turns "_" back into "/", so a callsign key such as "CALL/P"
                     ' can match the file "CALL_P ...". It compares with Butt_KenDT.Text, not
@@ -459,20 +468,20 @@ Public Class QSL_card
     Friend Sub JpgInput(FilName As String)
         FilName = Replace(FilName, "/", "_")
         If Regex.IsMatch(FilName, "[0-9]{4,6}") Then
-            Dim c As String() = System.IO.Directory.GetFiles(QslPath(3), FilName & ".JPG")
+            Dim c As String() = System.IO.Directory.GetFiles(QslPath(3), FilName & ".jpg")
             For Each HenData As String In c
                 Dim xStr As String = UCase(HenData)
                 If InStr(xStr, FilName) > 0 Then
-                    PictureBox_CARD.Image = Image.FromFile(xStr)
+                    PictureBox_CARD.Image = Image.FromFile(HenData)
                     Exit For
                 End If
             Next
         Else
-            Dim c As String() = System.IO.Directory.GetFiles(QslPath(1), FilName & ".JPG")
+            Dim c As String() = System.IO.Directory.GetFiles(QslPath(1), FilName & ".jpg")
             For Each HenData As String In c
                 Dim xStr As String = UCase(HenData)
                 If InStr(xStr, FilName) > 0 Then
-                    PictureBox_CARD.Image = Image.FromFile(xStr)
+                    PictureBox_CARD.Image = Image.FromFile(HenData)
                     Exit For
                 End If
             Next
@@ -519,12 +528,16 @@ Public Class QSL_card
     Private Sub But_Manual_Click(sender As Object, e As EventArgs) Handles But_Manual.Click
         ' The URL is handed to the shell, which opens it in the default browser. Using only
         ' disposes the Process object.
-        Using p As System.Diagnostics.Process = New System.Diagnostics.Process
-            With p
-                .StartInfo.FileName = "https://manual-site.example/docs/QSLカードマニアル.pdf"
-                .Start()
-            End With
-        End Using
+        Try
+            Using p As System.Diagnostics.Process = New System.Diagnostics.Process
+                With p
+                    .StartInfo.FileName = "https://manual-site.example/docs/QSLカードマニアル.pdf"
+                    .Start()
+                End With
+            End Using
+        Catch ex As Exception
+            ErrRight("★　「ＱＳＬカード　マニアル表示」で次のエラーがありました。 " & vbCrLf & "    " & ex.Message)
+        End Try
 
     End Sub
 
@@ -571,6 +584,15 @@ Public Class QSL_card
         End Select
     End Sub
 
+
+    ''' <summary>
+    ''' Cls：表示中のカードと関連リストを消します。
+    ''' </summary>
+    Private Sub But_Cls_Click(sender As Object, e As EventArgs) Handles But_Cls.Click
+        PictureBox_CARD.Image = Nothing
+        List_Kanren.Items.Clear()
+        Label_KENSU.Text = "0"
+    End Sub
 
     Private Sub But_Hiyoujun_MouseDown(sender As Object, e As MouseEventArgs) Handles But_Hiyoujun.MouseDown
         Select Case e.Button

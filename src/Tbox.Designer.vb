@@ -81,6 +81,7 @@ Partial Class Tbox
         Me.Combo1.DropDownHeight = 500
         Me.Combo1.FormattingEnabled = True
         Me.Combo1.IntegralHeight = False
+        Me.Combo1.Items.AddRange(New Object() {"01　P-1", "02　P-2", "03　P-3", "04　P-4", "05　P-5", "06　P-6", "07　P-7", "08　P-8", "09　P-9", "10　P-10", "11　P-11", "12　P-12", "13　P-13", "14　P-14", "15　P-15", "16　P-16", "17　P-17", "18　P-18", "19　P-19", "20　P-20"})
         Me.Combo1.Location = New System.Drawing.Point(256, 74)
         Me.Combo1.Name = "Combo1"
         Me.Combo1.Size = New System.Drawing.Size(194, 24)

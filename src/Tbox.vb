@@ -57,7 +57,7 @@ Public Class Tbox
             Label.Text = FormData & vbCrLf
             ' The form has AutoSize on. Shrinking it to 10x10 lowers the size floor, so the window
             ' fits the new label instead of keeping the size of an earlier, longer message.
-            Me.Width = 10 : Me.Height = 10
+            Me.ClientSize = New Size(10, 10)
 
             'パラメタ１＝Button１の表示設定　ボタンが必要なし Dt1=0　　あり=Dt1=XXX,XXX,XXX,XXX(X:=数字３桁)
             If Len(Dt1) > 0 Then
@@ -200,7 +200,7 @@ Public Class Tbox
                 Me.Location = New System.Drawing.Point(0, -529)
             End If
 
-            Label.Text = "" : Label.Text = FormData & vbCrLf : Me.Width = 10 : Me.Height = 10
+            Label.Text = "" : Label.Text = FormData & vbCrLf : Me.ClientSize = New Size(10, 10)
             Label.Text = FormData & vbCrLf
             Me.TopMost = True
 
@@ -240,7 +240,7 @@ Public Class Tbox
         Label.Font = New Font(FontName, 14)
 
         Try
-            Label.Text = "" : Label.Text = FormData & vbCrLf : Me.Width = 10 : Me.Height = 10
+            Label.Text = "" : Label.Text = FormData & vbCrLf : Me.ClientSize = New Size(10, 10)
             ' MsgCK adds the closing notice after the message and uses a larger font than Msg and
             ' Msg1.
             Label.Text = FormData & vbCrLf & vbCrLf & "上記は重要メッセージです。この画面の終了は閉じるボタンです。"
@@ -395,7 +395,7 @@ Public Class Tbox
         Catch ex As Exception
             MsgBox("★　次のエラーがありました。メール送信" & vbCrLf & vbCrLf & ex.Message & vbCrLf & vbCrLf & "環境設定の" & vbCrLf & "   [ 00010090  email ]　メールアドレス" & vbCrLf &
                                 "   [ 00010110  emailserver ]　サーバー" & vbCrLf & "を確認してください。" & vbCrLf & vbCrLf & vbCrLf &
-                                "エラー情報（確認用参考出力です）" & vbCrLf & "senderMail=" & senderMail & "  sc.Host=" & sc.Host & "  subject=" & subject & "  body=" & body)
+                                "エラー情報（確認用参考出力です）" & vbCrLf & "senderMail=" & senderMail & "  sc.Host=" & sc?.Host & "  subject=" & subject & "  body=" & body)
         End Try
         Beep()
     End Sub
@@ -653,8 +653,8 @@ Public Class Tbox
             Select Case TaskName4
                 Case "Main"
 
-                    TaskName = Mid(TaskName4, 1, InStr(TaskName4, "-") - 1)
-                    PageNo = Mid(TaskName4, InStr(TaskName4, "-") + 1)
+                    TaskName = Mid(TaskName4, 1, InStr(TaskName4 & "-", "-") - 1)
+                    PageNo = Mid(TaskName4, InStr(TaskName4 & "-", "-") + 1)
 
 
                 Case Else

@@ -24,7 +24,7 @@ Partial Friend Class Telnet
     Private Sub But_SSB_Click(sender As Object, e As EventArgs) Handles But_SSB.Click
         Txt_Find("SSB", 25, 3, "", 0, 0, "", 0, 0)
 
-        My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & (Sound(10))) Then My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
 
         If Check_Siborikomi.Checked = True Then
             Check_Siborikomi.Checked = False
@@ -35,7 +35,7 @@ Partial Friend Class Telnet
     Private Sub But_RTTY_Click(sender As Object, e As EventArgs) Handles But_RTTY.Click
         Txt_Find("RTTY", 25, 4, "", 0, 0, "", 0, 0)
 
-        My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & (Sound(10))) Then My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
 
         If Check_Siborikomi.Checked = True Then
             Check_Siborikomi.Checked = False
@@ -46,7 +46,7 @@ Partial Friend Class Telnet
     Private Sub But_PSK_Click(sender As Object, e As EventArgs) Handles But_PSK.Click
         Txt_Find("PSK", 25, 3, "", 0, 0, "", 0, 0)
 
-        My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & (Sound(10))) Then My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
 
         If Check_Siborikomi.Checked = True Then
             Check_Siborikomi.Checked = False
@@ -57,7 +57,7 @@ Partial Friend Class Telnet
     Private Sub Butt_Ft_Click(sender As Object, e As EventArgs) Handles Butt_Ft.Click
         Txt_Find("FT", 25, 2, "", 0, 0, "", 0, 0)
 
-        My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & (Sound(10))) Then My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
 
         If Check_Siborikomi.Checked = True Then
             Check_Siborikomi.Checked = False
@@ -74,7 +74,7 @@ Partial Friend Class Telnet
             ErrRight("★　「ワーク欄コール検索 3-2」で次のエラーがありました (TELNET) PdcallL=" & (But_CAL.Text) & vbCrLf & "    " & (ex.Message))
         End Try
 
-        My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & (Sound(10))) Then My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
 
         If Check_Siborikomi.Checked = True Then
             Check_Siborikomi.Checked = False
@@ -168,7 +168,7 @@ Partial Friend Class Telnet
         Dim dxKEN As Integer = 0
 
         Try
-            For i = 0 To j - 1
+            For i = 0 To j
 
                 If TelNetDataGridView.CurrentCell.Value Is Nothing Then
                     Continue For
@@ -336,7 +336,7 @@ Partial Friend Class Telnet
 
         TimerKenRef = 0                                             ' Wait表示のリセット
 
-        My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & (Sound(10))) Then My.Computer.Audio.Play("c:\windows\media\" & (Sound(10)), AudioPlayMode.Background)
 
 
     End Sub

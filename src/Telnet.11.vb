@@ -223,7 +223,7 @@ Partial Class Telnet
         Text_Indication.BackColor = Color.PaleTurquoise
         ' The counter is reset after each finished search.
         TimerKenRef = 0
-        My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & Sound(10)) Then My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
     End Sub
 
     Private Sub But_DelQSO_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles But_DelDupe.MouseDown

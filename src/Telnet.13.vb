@@ -92,7 +92,7 @@ Partial Friend Class Telnet
                 TelnetAllDbUpdate("ペディション再構築（登録）")
             End If
             Tbox.P_Bar.Value = 0
-            My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background) ' チャイムを突く
+            If My.Computer.FileSystem.FileExists("c:\windows\media\" & Sound(10)) Then My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background) ' チャイムを突く
             ' This runs even when the user answers No, so ended expeditions are then deleted
             ' without any confirmation. The early exits for an empty list or an empty year of log
             ' data skip it.
@@ -180,7 +180,7 @@ Partial Friend Class Telnet
             Else
                 Voice("終了しました")
             End If
-            PedStationBindingSource.Sort = "PdcallL"
+            PedStationBindingSource.Sort = "PDcallL"
             Dim K_Itm As Integer = PedStationBindingSource.Count
             Label_Count.Text = K_Itm
         Catch ex As Exception
@@ -258,7 +258,7 @@ Partial Friend Class Telnet
             Else
                 Voice("終了しました")
             End If
-            PedStationBindingSource.Sort = "PdcallL"
+            PedStationBindingSource.Sort = "PDcallL"
             Dim K_Itm As Integer = PedStationBindingSource.Count
             Label_Count.Text = K_Itm
         Catch ex As Exception
@@ -329,7 +329,8 @@ Partial Friend Class Telnet
 
         'コールサイン読み込み用のArrayバッファ
         Club_bufferData = New Byte(1024) {}
-        Pedition.ListClub.Items.Clear()
+        ' Pedition's default instance belongs to the UI thread, so the clear is marshalled with Invoke.
+        Me.Invoke(New MethodInvoker(Sub() Pedition.ListClub.Items.Clear()))
         'コールサイン読み込み開始
         Dim asyncResult As System.IAsyncResult = myStream.BeginRead(Club_bufferData, 0, Club_bufferData.Length, AddressOf Club_ReadCallback, myStream)
     End Sub
@@ -445,7 +446,7 @@ Partial Friend Class Telnet
 
         'コールサイン読み込み用のArrayバッファ
         Ped_bufferData = New Byte(1024) {}
-        Pedition.List_PED.Items.Clear()
+        Me.Invoke(New MethodInvoker(Sub() Pedition.List_PED.Items.Clear()))
         'コールサイン読み込み開始
         Dim asyncResult As System.IAsyncResult = myStream.BeginRead(Ped_bufferData, 0, Ped_bufferData.Length, AddressOf Ped_ReadCallback, myStream)
     End Sub

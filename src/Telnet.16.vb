@@ -167,9 +167,8 @@ nextstep:
             '交信運用
             If HAMCANDataGridView(9, KeyIndex2).Value.ToString <> "R" Then
                 Jt_CanQso = "MIX"
-                ' A missing sound file throws here and lands in the catch below, whose message
-                ' asks for the WAV files.
-                My.Computer.Audio.Play("c:\windows\media\" & Module1.Sound(9), AudioPlayMode.Background)
+                ' A missing sound file is skipped (under Mono its background load would throw off the UI thread).
+                If My.Computer.FileSystem.FileExists("c:\windows\media\" & Module1.Sound(9)) Then My.Computer.Audio.Play("c:\windows\media\" & Module1.Sound(9), AudioPlayMode.Background)
 
                 '交信モード
             ElseIf HAMCANDataGridView(12, KeyIndex2).Value.ToString <> "R" _

@@ -55,6 +55,8 @@ Partial Friend Class Telnet
         'ＤＢデータの読込
         '-------------------------------------------------------------------------------------
         Main_to_telnet_all()                     ' テルネットログ
+        ' 年間ＤＸＣＣ表が初期（空）の場合は構築する（取込済データのメモリー化と年間Ｎｅｗ判定が参照するため）
+        If Me.JALVOLINDataSet.NenHamCan.Rows.Count < 1 Then NenDxccMente()
 
         Voice("テルネット 開始")
 
@@ -189,6 +191,8 @@ Partial Friend Class Telnet
         Try
             Text_Indication.Font = New Font(FontName, 14)
             TelNetDataGridView.DefaultCellStyle.Font = New Font(FontName, 13)
+            ' Mono draws no cell text in a row lower than the font's line, so the rows follow the font.
+            TelNetDataGridView.RowTemplate.Height = TelNetDataGridView.DefaultCellStyle.Font.Height + 6
             NenHamCanDataGridView.DefaultCellStyle.Font = New Font(FontName, 10)
             PedStationDataGridView.DefaultCellStyle.Font = New Font(FontName, 10)
             ' Column 0 overrides the grid-wide font. If the grid has no columns this throws and

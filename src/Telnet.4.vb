@@ -459,7 +459,7 @@ Partial Friend Class Telnet
         End Try
         Try
             KanRead("FT_Henkan")
-            If KanReDt = "1" Then Pedition.Check_Up.Checked = True
+            If KanReDt = "1" Then Check_FT_Henkan.Checked = True
         Catch ex As Exception
             Eraa = Eraa & vbCrLf & "環境設定の「 FT_Henkan 」でエラーが発生しました。　環境読出しＤＴ=[" & KanReDt & "]" & vbCrLf & "    " & ex.Message
         End Try

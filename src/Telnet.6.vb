@@ -352,7 +352,7 @@ Partial Friend Class Telnet
                     " Frq=" & PD_frq & " Mode=" & PD_mode & "  " & Now.ToString & vbCrLf & Text_TelnetMSG.Text
                 Exit Sub
             End If
-            Me.HAMLOGBindingSource.Sort = "DATETIME ASC"
+            Me.HAMLOGBindingSource.Sort = "DateTime ASC"
             ' A single quote is doubled so the call is valid inside the DataView filter literal.
             HAMLOGBindingSource.Filter = "CallSign = '" & Replace(Trim(PD_cal), "'", "''") & "'"
             ' The filter and sort stay applied to HAMLOGBindingSource after this method returns.

@@ -318,7 +318,7 @@ Partial Class Telnet
                 '　総件数表示
                 Dim UPDT_cnt As Integer = PedStationBindingSource.Count
                 Label_Count.Text = CStr(UPDT_cnt)
-                PedStationBindingSource.Sort = "PdcallL"
+                PedStationBindingSource.Sort = "PDcallL"
             Case 2      'ＤＸＣＣ表
                 Txt_Find_OR("C", 13, 1, "P", 13, 1, "PandC", 0, 0)
             Case 3      '統計集計

@@ -37,7 +37,7 @@ Partial Class Telnet
                 Check_Siborikomi.Checked = False
                 Check_Siborikomi.BackColor = Color.Cyan
             End If
-            My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
+            If My.Computer.FileSystem.FileExists("c:\windows\media\" & Sound(10)) Then My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
         Catch ex As Exception
             ErrRight("★　「８０ｍ抽出」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
         End Try
@@ -77,7 +77,7 @@ Partial Class Telnet
                 Check_Siborikomi.Checked = False
                 Check_Siborikomi.BackColor = Color.Cyan
             End If
-            My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
+            If My.Computer.FileSystem.FileExists("c:\windows\media\" & Sound(10)) Then My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
         Catch ex As Exception
             ErrRight("★　「２０ｍ抽出」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
         End Try
@@ -112,7 +112,7 @@ Partial Class Telnet
                 Check_Siborikomi.Checked = False
                 Check_Siborikomi.BackColor = Color.Cyan
             End If
-            My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
+            If My.Computer.FileSystem.FileExists("c:\windows\media\" & Sound(10)) Then My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
         Catch ex As Exception
             ErrRight("★　「１５ｍ抽出」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
         End Try
@@ -181,7 +181,7 @@ Partial Class Telnet
             ErrRight("★　「部分ニュー」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
         End Try
         ' This sits outside the Try, so the sound plays even after an error.
-        My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & Sound(10)) Then My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
     End Sub
     Private Sub But_DxmNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_DxmNew.Click
         Try
@@ -189,7 +189,7 @@ Partial Class Telnet
         Catch ex As Exception
             ErrRight("★　「モードニュー抽出」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
         End Try
-        My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & Sound(10)) Then My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
     End Sub
 
     Private Sub But_IoTA_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles But_IoTA.MouseDown
@@ -320,7 +320,7 @@ JumpE:
         ' This runs after the Try, so TimerKenRef is reset and the sound plays even when the
         ' search failed.
         TimerKenRef = 0
-        My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & Sound(10)) Then My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
     End Sub
 
     Private Sub But_FRQ1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles But_FRQ5.MouseDown,
@@ -378,7 +378,7 @@ JumpE:
         Catch ex As Exception
             Call ErrRight("★　「周波数1K」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
         End Try
-        My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & Sound(10)) Then My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
     End Sub
     Friend Sub But_FRQ5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles But_FRQ5.Click
         Dim u As String = Trim(Main.Text_FRQ.Text)
@@ -408,7 +408,7 @@ JumpE:
         Catch ex As Exception
             Call ErrRight("★　「周波数5K」で次のエラーがありました " & vbCrLf & "    " & ex.Message)
         End Try
-        My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & Sound(10)) Then My.Computer.Audio.Play("c:\windows\media\" & Sound(10), AudioPlayMode.Background)
 
     End Sub
 

@@ -27,7 +27,7 @@ Partial Friend Class Telnet
         End Try
 
         ' This sits outside the Try, so the click sound plays even when the lookup fails.
-        My.Computer.Audio.Play("c:\windows\media\" & Sound(10), _
+        If My.Computer.FileSystem.FileExists("c:\windows\media\" & Sound(10)) Then My.Computer.Audio.Play("c:\windows\media\" & Sound(10), _
                    AudioPlayMode.Background)
     End Sub
     Private Sub List_Date_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles List_Date.MouseDown

@@ -531,9 +531,9 @@ Partial Class Work
         'Date_End
         '
         Me.Date_End.CalendarFont = New System.Drawing.Font("ＭＳ ゴシック", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Date_End.CustomFormat = "YYYY/MM/dd"
+        Me.Date_End.CustomFormat = "yyyy/MM/dd"
         Me.Date_End.Font = New System.Drawing.Font("Takaoゴシック", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Date_End.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.Date_End.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Date_End.Location = New System.Drawing.Point(141, 35)
         Me.Date_End.Name = "Date_End"
         Me.Date_End.ShowUpDown = True
@@ -545,9 +545,9 @@ Partial Class Work
         'Date_Start
         '
         Me.Date_Start.CalendarFont = New System.Drawing.Font("ＭＳ ゴシック", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Date_Start.CustomFormat = ""
+        Me.Date_Start.CustomFormat = "yyyy/MM/dd"
         Me.Date_Start.Font = New System.Drawing.Font("Takaoゴシック", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Date_Start.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.Date_Start.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Date_Start.Location = New System.Drawing.Point(141, 1)
         Me.Date_Start.Name = "Date_Start"
         Me.Date_Start.ShowUpDown = True

@@ -50,7 +50,7 @@ Public Class Work
             Radio_WAS.Checked = True
 
             'ワークフォームの起動時には１ヶ月前を設定
-            Date_Start.Text = Format(DateAdd(DateInterval.Day, -30, Now), "yyyy/MM/dd HH:mm:ss").ToString
+            Date_Start.Text = Format(DateAdd(DateInterval.Day, -30, Now), "yyyy/MM/dd").ToString
             ' WasMemory entries 0, 1 and 2 fill the WAS, LOTW and FT views, in that order.
             Text_WAS.Text = Module1.WasMemory(0)
             Text_LOTW.Text = Module1.WasMemory(1)
@@ -132,7 +132,7 @@ Public Class Work
                     Mid(Date_End.Text, 1, 10) & "*'"
             ' Sorting by callsign and then time puts identical records next to each other. The
             ' loop below compares each row only with the row before it.
-            Main.HAMLOGBindingSource.Sort = "Callsign,DATETIME DESC"
+            Main.HAMLOGBindingSource.Sort = "Callsign,DateTime DESC"
             MAX_LINE = Main.HAMLOGBindingSource.Count - 1
             If MAX_LINE < 0 Then
                 Main.HAMLOGBindingSource.RemoveFilter()
@@ -188,10 +188,9 @@ Public Class Work
                 Tbox.P_Bar.Maximum = MAX_LINE + 1
                 For II As Integer = 0 To MAX_LINE
 
-                    ' Each pass removes the grid's current row. The count came from the Delete
-                    ' filter, so this relies on the current row landing on another filtered row
-                    ' after every removal.
-                    Main.HAMLOGDataGridView.Rows.Remove(Main.HAMLOGDataGridView.CurrentRow)
+                    ' Each pass removes the first row of the Delete filter, which the count came
+                    ' from.
+                    Main.HAMLOGBindingSource.RemoveAt(0)
                     KENSU = KENSU + 1
                 Next
                 Main.MainAllDbUpdate("デュープチェック")
@@ -351,15 +350,15 @@ Public Class Work
             IR = Text_LOTW.GetLineFromCharIndex(IX) + 1
             ' KIJUN is the index of the first character of the clicked line. The positions below
             ' are relative to it.
-            KIJUN = Text_LOTW.GetFirstCharIndexFromLine(IR - 1)
+            KIJUN = Text_LOTW.GetFirstCharIndexOfCurrentLine()
         ElseIf Radio_FtInput.Checked = True Then
             IX = Text_FtInput.SelectionStart + Text_FtInput.SelectionLength
             IR = Text_FtInput.GetLineFromCharIndex(IX) + 1
-            KIJUN = Text_FtInput.GetFirstCharIndexFromLine(IR - 1)
+            KIJUN = Text_FtInput.GetFirstCharIndexOfCurrentLine()
         Else
             IX = Text_WAS.SelectionStart + Text_WAS.SelectionLength
             IR = Text_WAS.GetLineFromCharIndex(IX) + 1
-            KIJUN = Text_WAS.GetFirstCharIndexFromLine(IR - 1)
+            KIJUN = Text_WAS.GetFirstCharIndexOfCurrentLine()
         End If
         Try
             Main.Junbi_Work_CLS()
@@ -929,8 +928,8 @@ Public Class Work
 
     ''' <summary>
     ''' Bound to But_NewChk. Stops unless was.CSV is on the desktop. With Check_Toricomi unchecked
-    ''' it applies the But_WAS_USA filter and scans MSG.TXT; when checked, nothing follows the file
-    ''' check.
+    ''' it applies the But_WAS_USA filter and lists the LoTW lines of MSG.TXT in the LOTW view; when
+    ''' checked, nothing follows the file check.
     ''' </summary>
     Private Sub But_NewChk_Click_1(sender As Object, e As EventArgs) Handles But_NewChk.Click
         Dim csvX As String
@@ -961,10 +960,16 @@ Public Class Work
                                 WorkYMD(1) = Trim(Mid(G, 9, 10))
                                 WorkYMD(2) = Trim(Mid(G, 52, 3))
                                 WorkYMD(3) = Trim(Mid(G, 42, 3))
+                                ' Each taken line goes to the LOTW view in the columns its click search
+                                ' reads: callsign 1-17, frequency from 18, mode from 28, then the date.
+                                WorkYMD(4) &= LSet(WorkYMD(1), 17) & LSet(WorkYMD(3), 10) & LSet(WorkYMD(2), 4) & WorkYMD(0) & vbCrLf
                             End If
                         End If
                     Loop
                 End Using
+                Text_LOTW.Text = WorkYMD(4)
+                Radio_LOTW.Checked = True
+                Text_LOTW.BringToFront()
             Else
 
             End If

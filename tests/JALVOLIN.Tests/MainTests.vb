@@ -26,7 +26,7 @@ Public Class MainTests
         Assert.Equal("JA", M.Text_PRE.Text)
         Assert.Equal("339", M.Text_DXno.Text)
         Assert.Equal("JAPAN", M.Text_QTH.Text)
-        Assert.Equal("25", M.Text_ZONE.Text)
+        Assert.Equal("AS-25", M.Text_ZONE.Text)
 
         M.Text_CAL.Text = "QQ9QQQ"
         M.CallKensaku()

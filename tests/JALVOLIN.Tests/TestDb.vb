@@ -45,10 +45,30 @@ Friend Module TestProgram
         UseProgramDir()
         If started Then Return
         started = True
+        PutWindowsSounds()
         JALVOLIN.Module1.KanEdit("非接続", "Tel_SetHP", "1", "")
         Forms.DormeLio.Show()
         Forms.DormeLio.But_Start.PerformClick()
         Application.DoEvents()
+    End Sub
+
+    ''' <summary>
+    ''' 効果音 c:\windows\media\... は Mono ではスレッドプールで読まれ、ファイルが無いとその例外がプロセスを
+    ''' 止めるので、データフォルダをカレントにして（MONO_IOMAP でそこを指す）短い WAV を置く。
+    ''' </summary>
+    Private Sub PutWindowsSounds()
+        Environment.CurrentDirectory = UseProgramDir()
+        Dim media = Path.Combine(Environment.CurrentDirectory, "c:", "windows", "media")
+        Directory.CreateDirectory(media)
+        Dim a = Text.Encoding.ASCII
+        For Each name In JALVOLIN.Module1.Sound.Concat({"Windows Background.wav"}).Where(Function(x) x <> "").Distinct()
+            Using bw As New BinaryWriter(File.Create(Path.Combine(media, name.ToLower())))
+                bw.Write(a.GetBytes("RIFF")) : bw.Write(36 + 80) : bw.Write(a.GetBytes("WAVEfmt "))
+                bw.Write(16) : bw.Write(CShort(1)) : bw.Write(CShort(1)) : bw.Write(8000) : bw.Write(8000)
+                bw.Write(CShort(1)) : bw.Write(CShort(8)) : bw.Write(a.GetBytes("data")) : bw.Write(80)
+                bw.Write(Enumerable.Repeat(CByte(128), 80).ToArray())
+            End Using
+        Next
     End Sub
 
 End Module
