@@ -269,7 +269,7 @@ INSERT INTO Kankyou (SortNo, Koumoku, KanData, Setsumei, Yobi) VALUES ('00020100
 INSERT INTO Kankyou (SortNo, Koumoku, KanData, Setsumei, Yobi) VALUES ('00020110', 'PICTURELOC', '120,80', '写真画面の位置（x,y）', 'GAMEN');
 INSERT INTO Kankyou (SortNo, Koumoku, KanData, Setsumei, Yobi) VALUES ('00020120', 'PICTURESIZE', '650,470', '写真画面の大きさ（幅,高さ）', 'GAMEN');
 INSERT INTO Kankyou (SortNo, Koumoku, KanData, Setsumei, Yobi) VALUES ('00020130', 'TELNET_X', '20', 'テルネット画面の位置 X', 'GAMEN');
-INSERT INTO Kankyou (SortNo, Koumoku, KanData, Setsumei, Yobi) VALUES ('00020140', 'TELNET_Y', '40', 'テルネット画面の位置 Y', 'GAMEN');
+INSERT INTO Kankyou (SortNo, Koumoku, KanData, Setsumei, Yobi) VALUES ('00020140', 'TELNET_Y', '420', 'テルネット画面の位置 Y', 'GAMEN');
 INSERT INTO Kankyou (SortNo, Koumoku, KanData, Setsumei, Yobi) VALUES ('00020150', 'TELNET_Size', '1200,600', 'テルネット画面の大きさ（幅,高さ）', 'GAMEN');
 INSERT INTO Kankyou (SortNo, Koumoku, KanData, Setsumei, Yobi) VALUES ('00020160', 'TELNET_Splitter', '200', 'テルネット画面の分割位置', 'GAMEN');
 INSERT INTO Kankyou (SortNo, Koumoku, KanData, Setsumei, Yobi) VALUES ('00020170', 'Tel_Pedition_X', '100', 'ペディション画面の位置 X', 'GAMEN');

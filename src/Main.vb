@@ -140,6 +140,8 @@ Partial Friend Class Main
     ''' </summary>
     Friend Sub CallKensaku()
         Dim cal As String = UCase(Trim(Text_CAL.Text))
+        'ＦＴ８画面の強制入力モード（KyouyuDT(1)="1"）は一回限り：Text_CAL をそのまま検索し、ここで解除する
+        If KyouyuDT(1) = "1" Then KyouyuDT(1) = ""
         Try
             If Len(cal) < 1 Then
                 MainMsg("★　コールサインが入力されていません。")

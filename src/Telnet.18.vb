@@ -147,4 +147,32 @@ Partial Friend Class Telnet
 
 #End Region
 
+    ''' <summary>ＦＴ　オプション画面（GroupOption）の表示・非表示</summary>
+    Private Sub But_FT8option_Click(sender As Object, e As EventArgs) Handles But_FT8option.Click
+        GroupOption.Visible = Not GroupOption.Visible
+        If GroupOption.Visible Then GroupOption.BringToFront()
+    End Sub
+
+    ''' <summary>ＷＷＷ取込：ＤＸスケープから取り込む（But_WWken の MouseDown ヘルプの説明どおり）</summary>
+    Private Sub But_WWken_Click(sender As Object, e As EventArgs) Handles But_WWken.Click
+        Dxscape_In()
+    End Sub
+
+    ''' <summary>
+    ''' 表示欄のクリック：クリックした行（FastCopyMemory の固定幅：15 桁目から周波数、25 モード、30 コール）を
+    ''' メイン画面のワーク欄へ入れて検索する。
+    ''' </summary>
+    Private Sub Text_Indication_Click(sender As Object, e As EventArgs) Handles Text_Indication.Click
+        Dim s As String = Text_Indication.Text
+        Dim st As Integer = InStrRev(s, vbLf, Math.Max(Text_Indication.SelectionStart, 1)) + 1
+        Dim ln As String = Mid(s, st, InStr(st, s & vbCr, vbCr) - st)
+        Dim frq As String = Trim(Mid(ln, 15, 9))
+        If Len(Trim(Mid(ln, 30, 13))) < 1 OrElse Not IsAllDigit2(Replace(frq, ".", "")) Then Exit Sub
+        Main.Junbi_Work_CLS()
+        Main.Text_CAL.Text = Trim(Mid(ln, 30, 13))
+        Main.Text_FRQ.Text = frq
+        Main.Text_Mode.Text = Trim(Mid(ln, 25, 5))
+        Main.CallKensaku()
+    End Sub
+
 End Class

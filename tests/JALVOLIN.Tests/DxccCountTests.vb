@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports JALVOLIN.JALVOLINDataSetTableAdapters
 
 ''' <summary>
@@ -48,14 +47,9 @@ Public Class DxccCountTests
                            ({"Q0E1", "2024/07/07 16:00", "CW", "14.010", "905", "R", " "}),
                            ({"Q0X1", "2024/09/09 18:00", "CW", "18.100", "999", " ", " "}),
                            ({"Q0A4", "2024/10/10 19:00", "FT8", "50.313", "901", " ", " "})}
-                Dim r = M.JALVOLINDataSet.HAMLOG.NewRow()
-                For Each c As DataColumn In r.Table.Columns
-                    r(c) = " "
-                Next
                 n += 1
-                r("QSOno") = "DXT-" & n : r("Callsign") = q(0) : r("DateTime") = q(1) : r("Mode") = q(2) : r("FRQ") = q(3)
+                Dim r = NewQso("DXT-" & n, q(0), q(1), q(2), q(3))
                 r("DXCCno") = q(4) : r("QSLR") = q(5) : r("LoTW_R") = q(6) : r("MEMO1") = "dxcctest"
-                r.Table.Rows.Add(r)
             Next
         End If
         M.HAMLOGBindingSource.Filter = "MEMO1 = 'dxcctest'"
@@ -177,7 +171,7 @@ Public Class DxccCountTests
         Assert.Equal("1", D.Text_300.Text)     ' EU の MIX 受領（消滅の ･Q0E は数えない）
         Assert.Equal("1", D.Text_400.Text)     ' NA
         Assert.Equal("0", D.Text_500.Text)     ' OC は交信のみ
-        Assert.Equal("1", D.Text_515.Text)
+        Assert.Equal(M.JALVOLINDataSet.HAMCAN.Select("ZONE LIKE 'OC*' AND PRE NOT LIKE '･*'").Length.ToString, D.Text_515.Text)   ' OC の行数
         D.Radio_T.Checked = True
         Assert.Equal("1", D.Text_500.Text)
     End Sub
@@ -199,13 +193,12 @@ Public Class DxccCountTests
 
     <Fact>
     Public Sub MiddleButton_ShowsHelp_OtherButtonsDoNot()
-        Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic)
         M.Text_mainMSG.Text = ""
-        onMouseDown.Invoke(D.But_KenDxcc, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
+        Raise(D.But_KenDxcc, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
         Assert.Equal("", M.Text_mainMSG.Text)
-        onMouseDown.Invoke(D.But_KenDxcc, {New MouseEventArgs(MouseButtons.Middle, 1, 1, 1, 0)})
+        Middle(D.But_KenDxcc)
         Assert.StartsWith("Msg1 抽出データでＤＸＣＣマーク", M.Text_mainMSG.Text)
-        onMouseDown.Invoke(D.ComboBox1, {New MouseEventArgs(MouseButtons.XButton2, 1, 1, 1, 0)})
+        Raise(D.ComboBox1, "OnMouseDown", New MouseEventArgs(MouseButtons.XButton2, 1, 1, 1, 0))
         Assert.StartsWith("Msg1 集計条件", M.Text_mainMSG.Text)
         Forms.Tbox.Hide()
     End Sub

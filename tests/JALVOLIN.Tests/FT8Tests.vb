@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 
 ''' <summary>
 ''' ＦＴ８画面：表示のクリックでメイン画面へ、ALL.TXT の RR73 検索、ウォンテットの登録（FreeBox）。
@@ -14,10 +13,6 @@ Public Class FT8Tests
         Application.DoEvents()
         Return Forms.FT8
     End Function
-
-    Private Shared Sub Handler(o As Object, name As String)
-        o.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).Invoke(o, {o, EventArgs.Empty})
-    End Sub
 
     <Fact>
     Public Sub Rr73Search_ListsTheMatchingLinesOfAllTxt_NewestFirst()
@@ -64,6 +59,10 @@ Public Class FT8Tests
         ft.Text_DispData.SelectionStart = 36 : ft.Text_DispData.SelectionLength = 0
         Handler(ft, "Text_DispData_Click")
         Assert.Equal("PM95", Forms.Main.Text_GL.Text)
+        ' 強制入力の印は検索が受け取って消す（残るとオプション画面の Load が wsjtx.log を読みに行く）
+        Assert.Equal("", JALVOLIN.Module1.KyouyuDT(1))
+        ' クリックが残すグリッドの抽出を戻す
+        Forms.Main.HAMLOGBindingSource.RemoveFilter()
     End Sub
 
     <Fact>
@@ -82,7 +81,7 @@ Public Class FT8Tests
         Handler(ft, "But_WantedPre_Click")
         Dim fb2 = Forms.FreeBox
         fb2.Text_Data.Text = "ZZ"
-        Raise(fb2.But_Exit, "OnClick", EventArgs.Empty)
+        ClickOn(fb2.But_Exit)
         Assert.Equal("VK9 3Y0 P5 ", UCase(Kan("WantedPre")))
         Assert.True(fb2.IsDisposed OrElse Not fb2.Visible)
     End Sub

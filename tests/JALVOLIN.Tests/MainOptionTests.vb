@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports JALVOLIN.JALVOLINDataSetTableAdapters
 
 ''' <summary>
@@ -19,43 +18,21 @@ Public Class MainOptionTests
 
     ''' <summary>ボタンのクリック（Name_Click）を呼ぶ。</summary>
     Private Shared Sub Click(Name As String)
-        Dim o = Forms.MainOption
-        o.GetType().GetMethod(Name & "_Click", BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(o, {Nothing, EventArgs.Empty})
+        Handler(Forms.MainOption, Name & "_Click")
     End Sub
-
-    ''' <summary>処理中に出るメッセージボックスに a で答える（Mono の MessageBoxForm）。</summary>
-    Private Shared Function Answer(a As DialogResult) As Timer
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                   If f.GetType.Name = "MessageBoxForm" Then f.DialogResult = a
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
 
     ''' <summary>ログに１件加えて保存する（空欄は " "）。</summary>
     Private Shared Function AddQso(Cal As String, Dt As String, Mode As String, Frq As String, Optional GL As String = "PM95", Optional Hrs As String = "599") As DataRow
-        Dim t = Forms.Main.JALVOLINDataSet.HAMLOG
-        Dim r = t.NewRow
-        For Each c As DataColumn In t.Columns
-            r(c) = " "
-        Next
         No += 1
-        r("QSOno") = "24/05/01 10:00 " & No
-        r("Callsign") = Cal : r("DateTime") = Dt : r("Mode") = Mode : r("FRQ") = Frq : r("GL") = GL : r("HRS") = Hrs : r("MRS") = Hrs
-        r("PRE") = "JA" : r("DXCCno") = "339"
-        t.Rows.Add(r)
+        Dim r = NewQso("24/05/01 10:00 " & No, Cal, Dt, Mode, Frq)
+        r("GL") = GL : r("HRS") = Hrs : r("MRS") = Hrs : r("PRE") = "JA" : r("DXCCno") = "339"
         Forms.Main.MainAllDbUpdate("test")
         Return r
     End Function
 
     ''' <summary>データベースに保存されているその局の交信。</summary>
     Private Shared Function Saved(Cal As String) As DataRow()
-        Dim back As New JALVOLIN.JALVOLINDataSet
-        Call New HAMLOGTableAdapter().Fill(back.HAMLOG)
-        Return back.HAMLOG.Select("Callsign = '" & Cal & "'")
+        Return SavedLog().Select("Callsign = '" & Cal & "'")
     End Function
 
     <Fact>

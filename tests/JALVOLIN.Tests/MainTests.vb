@@ -1,6 +1,3 @@
-Imports System.IO
-Imports JALVOLIN.JALVOLINDataSetTableAdapters
-
 <Collection("Program")>
 Public Class MainTests
 
@@ -54,9 +51,7 @@ Public Class MainTests
         M.Text_MEMO1.Text = "overwritten"
         M.But_Overwrite_Click(Nothing, Nothing)
 
-        Dim back As New JALVOLIN.JALVOLINDataSet
-        Call New HAMLOGTableAdapter().Fill(back.HAMLOG)
-        Dim saved = back.HAMLOG.Select("Callsign = 'VK9ABC'")
+        Dim saved = SavedLog().Select("Callsign = 'VK9ABC'")
         Assert.Single(saved)
         Assert.Equal("overwritten", saved(0)("MEMO1"))
         Assert.Equal("14.025", saved(0)("FRQ"))

@@ -3,34 +3,6 @@ Imports System.Reflection
 Imports JALVOLIN.JALVOLINDataSetTableAdapters
 
 ''' <summary>
-''' 画面のイベント（保護メソッド OnXxx）を起こし、Handles でつないだハンドラーを通す。
-''' </summary>
-Friend Module UiEvents
-
-    Friend Sub Raise(c As Control, name As String, e As EventArgs)
-        GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
-    End Sub
-
-    Friend Sub Middle(c As Control)
-        Raise(c, "OnMouseDown", New MouseEventArgs(MouseButtons.Middle, 1, 1, 1, 0))
-    End Sub
-
-    Friend Function Kan(key As String) As String
-        JALVOLIN.Module1.KanRead(key)
-        Return JALVOLIN.Module1.KanReDt
-    End Function
-
-    ''' <summary>テルネット画面を開く（非接続なので TimerStart は走らない）。</summary>
-    Friend Function OpenTelnet() As JALVOLIN.Telnet
-        StartProgram()
-        Forms.Telnet.Show()
-        Application.DoEvents()
-        Return Forms.Telnet
-    End Function
-
-End Module
-
-''' <summary>
 ''' テルネット画面のオプション（TimerStart が読む環境設定へ登録）とヘルプ表示。
 ''' </summary>
 <Collection("Program")>
@@ -224,7 +196,7 @@ Public Class PeditionTests
         Assert.Equal("ZZ1NEW", Forms.Main.Text_CAL.Text)
 
         f.Label_Callsign.Text = "3Y0J"
-        Raise(f.Label_Callsign, "OnClick", EventArgs.Empty)
+        ClickOn(f.Label_Callsign)
         Assert.Equal("3Y0J", Forms.Main.Text_CAL.Text)
     End Sub
 
@@ -234,10 +206,10 @@ Public Class PeditionTests
         PedRow(t, "VP8PJ", "24CW", " ", "35PSK", " ")
         Dim f = P()
         f.PedSelect("VP8PJ")
-        Raise(f.T24C, "OnClick", EventArgs.Empty)
+        ClickOn(f.T24C)
         Assert.Equal("T", f.T24C.Text)
-        Raise(f.T35P, "OnClick", EventArgs.Empty)
-        Raise(f.T35P, "OnClick", EventArgs.Empty)
+        ClickOn(f.T35P)
+        ClickOn(f.T35P)
         Assert.Equal("R", f.T35P.Text)
 
         Dim back As New JALVOLIN.JALVOLINDataSet
@@ -246,7 +218,7 @@ Public Class PeditionTests
         Assert.Equal("T", r("24CW"))
         Assert.Equal("R", r("35PSK"))
 
-        Raise(f.T35P, "OnClick", EventArgs.Empty)
+        ClickOn(f.T35P)
         Assert.Equal(" ", f.T35P.Text)
     End Sub
 

@@ -4,7 +4,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' ＱＳＬ印刷（PRINT）、ＱＳＬカード表示（QSL_card）、ＧＬ地図（GLMAP）の仕事。印刷はプリンターを使わず、
-''' 印刷ページの処理（PrintPage）をビットマップへ描かせるか、ページをビットマップへ描く PrintController で確かめる。
+''' 印刷ページの処理（PrintPage）をビットマップへ描かせるか、印刷を取り消す PrintController で確かめる。
 ''' </summary>
 <Collection("Program")>
 Public Class PrintTests
@@ -16,44 +16,34 @@ Public Class PrintTests
     End Property
 
     ''' <summary>2001年1月のこの試験だけのログ（JA は2交信で1枚、マネージャ W9MGR の2局で1枚、発送済の1件）</summary>
-    Private Shared seeded As Boolean
-
     Private Sub Seed()
         StartProgram()
         Dim M = Forms.Main
-        If Not seeded Then
-            seeded = True
-            AddQso(M, "20010101100000", "JA9PRT", "2001/01/01 10:00", "CW", "7.012", "599", "JA", " ", " ", "PM95")
-            AddQso(M, "20010102100000", "JA9PRT", "2001/01/02 10:00", "SSB", "3.535", "59", "JA", " ", " ", "PM95")
-            AddQso(M, "20010103100000", "K9PRT", "2001/01/03 10:00", "FT8", "14.074", "-10", "K", "W9MGR", " ", "EN61")
-            AddQso(M, "20010104100000", "W9PRT/4", "2001/01/04 10:00", "CW", "21.020", "599", "K", "W9MGR", " ", "EM73")
-            AddQso(M, "20010105100000", "VK9PRT", "2001/01/05 10:00", "CW", "10.105", "599", "VK9X", " ", "T", "OH29")
+        If M.JALVOLINDataSet.HAMLOG.Select("QSOno = '20010105100000'").Length = 0 Then   ' 他のテストがログを消していれば作り直す
+            AddQso("20010101100000", "JA9PRT", "2001/01/01 10:00", "CW", "7.012", "599", "JA", " ", " ", "PM95")
+            AddQso("20010102100000", "JA9PRT", "2001/01/02 10:00", "SSB", "3.535", "59", "JA", " ", " ", "PM95")
+            AddQso("20010103100000", "K9PRT", "2001/01/03 10:00", "FT8", "14.074", "-10", "K", "W9MGR", " ", "EN61")
+            AddQso("20010104100000", "W9PRT/4", "2001/01/04 10:00", "CW", "21.020", "599", "K", "W9MGR", " ", "EM73")
+            AddQso("20010105100000", "VK9PRT", "2001/01/05 10:00", "CW", "10.105", "599", "VK9X", " ", "T", "OH29")
             M.MainAllDbUpdate("PrintTests")
         End If
     End Sub
 
     Private Sub OpenPrint()
         Seed()
+        Forms.Main.But_MainESC_Click(Nothing, Nothing)   ' 他の検索が残した抽出を外し、全表示から開く
         Forms.Main.But_PRINT.PerformClick()
         Application.DoEvents()
     End Sub
 
-    Private Shared Sub AddQso(M As JALVOLIN.Main, No As String, Cal As String, Dt As String, Mode As String, Frq As String, Rs As String, Pre As String, Mgr As String, QslT As String, GL As String)
-        Dim t = M.JALVOLINDataSet.HAMLOG
-        Dim r = t.NewRow()
-        For Each c As DataColumn In t.Columns : r(c) = " " : Next
-        r("QSOno") = No : r("Callsign") = Cal : r("DateTime") = Dt : r("Mode") = Mode : r("FRQ") = Frq
+    Private Shared Sub AddQso(No As String, Cal As String, Dt As String, Mode As String, Frq As String, Rs As String, Pre As String, Mgr As String, QslT As String, GL As String)
+        Dim r = NewQso(No, Cal, Dt, Mode, Frq)
         r("HRS") = Rs : r("MRS") = Rs : r("PRE") = Pre : r("Manager") = Mgr : r("QSLT") = QslT : r("GL") = GL
-        t.Rows.Add(r)
     End Sub
 
     Private Sub Tab(i As Integer)
         P.TabControl1.SelectedIndex = i
         Application.DoEvents()
-    End Sub
-
-    Private Shared Sub Click(c As Control)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
     ''' <summary>印刷ページの処理を 148x100mm（はがき横）のビットマップへ描き、黒・赤の点の数を返す</summary>
@@ -72,15 +62,14 @@ Public Class PrintTests
         End Using
     End Function
 
-    ''' <summary>Print() のページをビットマップへ描き、各ページの送付先と行数を記録する</summary>
-    Private Class BitmapController
+    ''' <summary>Print() の開始で各カードの送付先と行数を記録し、印刷は取り消す（プリンターが無くても通る）</summary>
+    Private Class CardController
         Inherits PrintController
         Friend Pages As New List(Of String)
-        Private bmp As New Bitmap(583, 394)
-        Public Overrides Function OnStartPage(document As PrintDocument, e As PrintPageEventArgs) As Graphics
+        Public Overrides Sub OnStartPrint(document As PrintDocument, e As PrintEventArgs)
             Pages.Add(Trim(JALVOLIN.Module1.Dt_QSO(26)) & ":" & JALVOLIN.Module1.rNum & ":" & JALVOLIN.Module1.Dt_QSO(1))
-            Return Graphics.FromImage(bmp)
-        End Function
+            e.Cancel = True
+        End Sub
     End Class
 
     Private Function Lines() As String()
@@ -162,7 +151,7 @@ Public Class PrintTests
         Assert.Equal(" W9MGR", Forms.Main.JALVOLINDataSet.HAMLOG.Select("Callsign = 'K9PRT'")(0)("PREsort"))
         Assert.Equal("QSLprint.TXT = 4", P.Label_QSLmaisu.Text)
         ' ⑤ カードＮＯ 2～2 のみ：1枚に2行
-        Dim pc As New BitmapController
+        Dim pc As New CardController
         P.PrintDocument2.PrintController = pc
         P.Text_StartNo.Text = "2" : P.TextEndNo.Text = "2"
         P.But_QSLprint.PerformClick()
@@ -173,10 +162,9 @@ Public Class PrintTests
         ' ⑦ 発行済：抽出した4件の QSLT を記号にしてＤＢへ
         P.Text_QslT.Text = "G"
         P.But_QslT.PerformClick()
-        Dim back As New JALVOLIN.JALVOLINDataSet
-        Call New JALVOLIN.JALVOLINDataSetTableAdapters.HAMLOGTableAdapter().Fill(back.HAMLOG)
-        Assert.Equal(4, back.HAMLOG.Select("DateTime LIKE '2001/01/*' AND QSLT = 'G'").Length)
-        Assert.Equal("T", back.HAMLOG.Select("Callsign = 'VK9PRT'")(0)("QSLT"))
+        Dim back = SavedLog()
+        Assert.Equal(4, back.Select("DateTime LIKE '2001/01/*' AND QSLT = 'G'").Length)
+        Assert.Equal("T", back.Select("Callsign = 'VK9PRT'")(0)("QSLT"))
         ' 発送済を除くと何も残らない
         P.But_DATE.PerformClick()
         Assert.Equal("0", P.Label_DtNumber.Text)
@@ -226,7 +214,7 @@ Public Class PrintTests
         Tab(0)
         P.Check_qslTdel.Checked = True
         P.Check_portable.Checked = False : P.Check_DTend.Checked = False : P.Check_JstGmt.Checked = False : P.Check_TAKAO.Checked = False : P.Check_KETA.Checked = False
-        Click(P.Check_KETA)
+        ClickOn(P.Check_KETA)
         JALVOLIN.Module1.KanRead("AllCardOption")
         Assert.Equal("100001", JALVOLIN.Module1.KanReDt)
         P.Radio_Form2.Checked = True

@@ -29,7 +29,7 @@ Public Class TboxTests
         Assert.StartsWith("試験のメッセージ", t.Label.Text)
         Assert.InRange(t.ClientSize.Height, t.Label.Height, 200)
         Assert.StartsWith("Msg1 試験のメッセージ", Forms.Main.Text_mainMSG.Text)
-        WorkTests.ClickOn(t.Label)
+        ClickOn(t.Label)
         Assert.False(t.Visible)
 
         t = Forms.Tbox
@@ -77,7 +77,7 @@ Public Class TboxTests
         Dim errs = ErrLogLength()
         t = Forms.Tbox
         t.Msg("説明の画面", "", "", "", "", "", "256,119,210,Main")
-        WorkTests.ClickOn(t.Text1)
+        ClickOn(t.Text1)
         Assert.False(t.Visible)
         Assert.Equal(errs, ErrLogLength())
     End Sub

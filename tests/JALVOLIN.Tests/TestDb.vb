@@ -91,3 +91,76 @@ End Class
 Public Class ProgramCollection
     Implements ICollectionFixture(Of ProgramFixture)
 End Class
+
+''' <summary>
+''' 画面のイベント（保護メソッド OnXxx）を起こし、Handles でつないだハンドラーを通す。
+''' </summary>
+Friend Module UiEvents
+
+    Friend Sub Raise(c As Control, name As String, e As EventArgs)
+        GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    Friend Sub ClickOn(c As Control)
+        Raise(c, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Friend Sub Middle(c As Control)
+        Raise(c, "OnMouseDown", New MouseEventArgs(MouseButtons.Middle, 1, 1, 1, 0))
+    End Sub
+
+    ''' <summary>フォームのハンドラー（非公開も）を名前で呼ぶ。</summary>
+    Friend Sub Handler(o As Object, name As String)
+        o.GetType().GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public).Invoke(o, {o, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>処理中に出るメッセージボックスに a で答える（Mono の MessageBoxForm）。Using で止める。</summary>
+    Friend Function Answer(a As DialogResult) As Timer
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   If f.GetType.Name = "MessageBoxForm" Then f.DialogResult = a
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
+    Friend Function Kan(key As String) As String
+        JALVOLIN.Module1.KanRead(key)
+        Return JALVOLIN.Module1.KanReDt
+    End Function
+
+    ''' <summary>テルネット画面を開く（非接続なので TimerStart は走らない）。</summary>
+    Friend Function OpenTelnet() As JALVOLIN.Telnet
+        StartProgram()
+        Forms.Telnet.Show()
+        Application.DoEvents()
+        Return Forms.Telnet
+    End Function
+
+End Module
+
+''' <summary>
+''' 各テストは自分の交信（自分だけのコール・番号）をメイン画面のログに置き、それだけを確かめる。
+''' </summary>
+Friend Module TestLog
+
+    ''' <summary>メイン画面のログに交信を１件加える（他の欄は " "）。保存は呼ぶ側が MainAllDbUpdate で。</summary>
+    Friend Function NewQso(no As String, cal As String, dt As String, mode As String, frq As String) As DataRow
+        Dim t = Forms.Main.JALVOLINDataSet.HAMLOG
+        Dim r = t.NewRow()
+        For Each c As DataColumn In t.Columns : r(c) = " " : Next
+        r("QSOno") = no : r("Callsign") = cal : r("DateTime") = dt : r("Mode") = mode : r("FRQ") = frq
+        t.Rows.Add(r)
+        Return r
+    End Function
+
+    ''' <summary>データベースに保存されているログ。</summary>
+    Friend Function SavedLog() As JALVOLIN.JALVOLINDataSet.HAMLOGDataTable
+        Dim back As New JALVOLIN.JALVOLINDataSet
+        Call New JALVOLIN.JALVOLINDataSetTableAdapters.HAMLOGTableAdapter().Fill(back.HAMLOG)
+        Return back.HAMLOG
+    End Function
+
+End Module
