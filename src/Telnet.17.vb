@@ -369,48 +369,6 @@ Partial Friend Class Telnet
 
 #End Region
 
-#Region "ＱＳＬマネジャー"
-
-    ''' <summary>
-    ''' メッセージから取り出したマネジャー文字列を整理。コールサインでない場合や本人の場合は空にする
-    ''' </summary>
-    Private Sub QSLManager_Check(ByRef Manager As String, ByVal DxCall As String)
-        Dim w As String = UCase(Trim(Manager))
-        If InStr(w, " ") > 0 Then w = Mid(w, 1, InStr(w, " ") - 1)
-        w = w.Trim("."c, ","c, ":"c, ";"c, "!"c)
-        Dim Chk As String = w
-        NG_Call(Chk)
-        If Chk = "NgCall" OrElse w = UCase(Trim(DxCall)) Then w = ""
-        Manager = w
-    End Sub
-
-    ''' <summary>
-    ''' マネジャー情報（PK_QSL：DX_NAME、Manager、UP_NAME）をＤＢへ登録しメッセージ欄へ表示
-    ''' </summary>
-    Private Sub QSLManager_up(ByVal DxCall As String, ByVal Manager As String, ByVal UpCall As String)
-        Try
-            Dim tb As DataTable = Me.JALVOLINDataSet.PK_QSL
-            Dim Adapter As New JALVOLINDataSetTableAdapters.PK_QSLTableAdapter()
-            If tb.Rows.Count = 0 Then Adapter.Fill(Me.JALVOLINDataSet.PK_QSL)
-            Dim Ari() As DataRow = tb.Select("DX_NAME = '" & Replace(Trim(DxCall), "'", "''") & "' AND Manager = '" & Replace(Manager, "'", "''") & "'")
-            If Ari.Length > 0 Then Exit Sub
-            Dim r As DataRow = tb.NewRow()
-            r("DATE_TIME") = Format(Now, "yyyy/MM/dd HH:mm")
-            r("DX_NAME") = Cut(Trim(DxCall), 15)
-            r("Manager") = Cut(Manager, 37)
-            r("UP_NAME") = Cut(Trim(UpCall), 15)
-            r("YOBI1") = " "
-            r("FirstDate") = Format(Now, "yyyy/MM/dd")
-            tb.Rows.Add(r)
-            Adapter.Update(r)
-            Text_TelnetMSG.Text = "☆　ＱＳＬマネジャー　" & Trim(DxCall) & " ⇒ " & Manager & "（" & Trim(UpCall) & "）" & vbCrLf & Text_TelnetMSG.Text
-        Catch ex As Exception
-            ErrRight("★　「ＱＳＬマネジャー登録」で次のエラーがありました　Call=[" & DxCall & "] Manager=[" & Manager & "]" & vbCrLf & "    " & ex.Message)
-        End Try
-    End Sub
-
-#End Region
-
 #Region "スポット登録（ＤＢ・メモリー・バンドスコープ）"
 
     Private Shared Function Cut(ByVal Dt As String, ByVal MaxLen As Integer) As String

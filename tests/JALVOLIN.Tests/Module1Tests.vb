@@ -64,4 +64,22 @@ Public Class Module1Tests
         Assert.Equal("NgCall", c)
     End Sub
 
+    <Fact>
+    Public Sub QslManager_IsCleanedAndStoredOncePerStation()
+        UseProgramDir()
+        Dim m = "w1mgr, thanks"
+        QSLManager_Check(m, "VK9XX")
+        Assert.Equal("W1MGR", m)
+        m = "VK9XX"
+        QSLManager_Check(m, "VK9XX")
+        Assert.Equal("", m)
+        QSLManager_up("VK9XX", "W1MGR", "JA1ABC")
+        QSLManager_up("VK9XX", "K2MGR", "JA1ABC")
+        Dim t As New JALVOLIN.JALVOLINDataSet.PK_QSLDataTable
+        Call New JALVOLIN.JALVOLINDataSetTableAdapters.PK_QSLTableAdapter().Fill(t)
+        Dim rows = t.Select("DX_NAME = 'VK9XX'")
+        Assert.Single(rows)
+        Assert.Equal("K2MGR", rows(0)("Manager"))
+    End Sub
+
 End Class

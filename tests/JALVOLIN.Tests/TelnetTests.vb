@@ -133,6 +133,14 @@ Public Class TelnetTests
         Assert.Equal("344", Forms.Main.Text_DXno.Text)
         Assert.Contains("P5ABC", T.Text_Indication.Text)
         Assert.DoesNotContain("VK9XX", T.Text_Indication.Text)
+
+        ' 表示欄の行をクリックしても同じく取り込んで検索する
+        Forms.Main.But_CLS_Click(Nothing, Nothing)
+        T.Text_Indication.SelectionStart = T.Text_Indication.Text.IndexOf("P5ABC")
+        ClickOn(T.Text_Indication)
+        Assert.Equal("P5ABC", Forms.Main.Text_CAL.Text)
+        Assert.Equal("3.525.0", Forms.Main.Text_FRQ.Text)
+        Assert.Equal("344", Forms.Main.Text_DXno.Text)
     End Sub
 
     <Fact>
