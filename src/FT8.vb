@@ -195,7 +195,8 @@ Partial Friend Class FT8
             ' column finds no word.
             Text_DispData.SelectionLength = 36
 
-            strSel = UCase(Text_DispData.SelectedText)
+            ' 選択文字でなく本文から取る（Mono はクリック後の２回目の選択で SelectedText が空になる）
+            strSel = UCase(Mid(Text_DispData.Text, LineT + 1, 36))
             strAll = strSel
             Dim HeadB As String = ""
             Dim WorkStr As String = ""
@@ -362,12 +363,13 @@ Partial Friend Class FT8
             Text_HelpBox.Height = 0
             ' Dt is the text, Ti the display time in ms and Hi the box height in px.
             Text_HelpBox.Text = Dt
-            Text_HelpBox.BringToFront()
             ' When the timer ticks, the box is only sent behind the data. Its text stays until the
             ' next message.
             Timer_Msg.Enabled = True
             Timer_Msg.Interval = Ti
             Text_HelpBox.Height = Hi
+            ' 高さ０の間は前面化が効かない（Mono）ので、高さを戻してから前面へ
+            Text_HelpBox.BringToFront()
         Catch ex As Exception
             Text_MainMsgData("トップ表示に設定しました。", 3000, 42)
             Tbox.Msg1("メッセージトップ表示" & vbCrLf & "    " & ex.Message)
@@ -558,9 +560,9 @@ Partial Friend Class FT8
             If Len(WorkText) < 1 Then
                 Call Voice("検索結果は有りません")
             Else
-                ' The box height is 12 px per line plus 12. For example, 51 lines give 624 px,
-                ' shown for 30 s.
-                Text_MainMsgData(WorkText, 30000, CntLine * 12 + 12)
+                ' The box height is 18 px per line (the 12 pt font's line, as in the help) plus 12.
+                ' For example, 3 lines give 66 px, shown for 30 s.
+                Text_MainMsgData(WorkText, 30000, CntLine * 18 + 12)
             End If
 
         Catch ex As Exception
