@@ -77,7 +77,8 @@ Partial Friend Class PRINT
                 ' There is no Exit For, so if the printer lists several JapanesePostcard sizes,
                 ' the last one wins.
                 For Each size As PaperSize In PrintDocument2.PrinterSettings.PaperSizes
-                    If size.Kind = psa Then
+                    ' Mono は はがき（100x148mm = 394x583 / 100インチ）を Kind=Custom で返すため大きさでも判定
+                    If size.Kind = psa OrElse (Math.Abs(size.Width - 394) < 2 AndAlso Math.Abs(size.Height - 583) < 2) Then
                         PrintDocument2.DefaultPageSettings.PaperSize = size
                         buf = True
                     End If
@@ -209,7 +210,7 @@ Partial Friend Class PRINT
                 Dim psa As Printing.PaperKind = PaperKind.JapanesePostcard
                 Dim buf As Boolean = False
                 For Each size As PaperSize In PrintDocument3.PrinterSettings.PaperSizes
-                    If size.Kind = psa Then
+                    If size.Kind = psa OrElse (Math.Abs(size.Width - 394) < 2 AndAlso Math.Abs(size.Height - 583) < 2) Then
                         PrintDocument3.DefaultPageSettings.PaperSize = size
                         buf = True
                     End If
