@@ -14,13 +14,14 @@ Partial Class PRINT
 
     ''' <summary>
     ''' Fonts read FontName once, at form construction; later changes are ignored.
+    ''' Sizes are the points written as millimetres in world units, for the card pages (see MmUnit).
     ''' </summary>
-    ReadOnly Fo9 As New Font(FontName, 9)
-    ReadOnly Fo10 As New Font(FontName, 10)
-    ReadOnly Fo12 As New Font(FontName, 12)
-    ReadOnly Fo16 As New Font(FontName, 16)
-    ReadOnly Fo18 As New Font(FontName, 18)
-    ReadOnly Fo20 As New Font(FontName, 20)
-    ReadOnly Fo36 As New Font(FontName, 36)
+    ReadOnly Fo9 As New Font(FontName, 9 * 25.4F / 72, FontStyle.Regular, GraphicsUnit.World)
+    ReadOnly Fo10 As New Font(FontName, 10 * 25.4F / 72, FontStyle.Regular, GraphicsUnit.World)
+    ReadOnly Fo12 As New Font(FontName, 12 * 25.4F / 72, FontStyle.Regular, GraphicsUnit.World)
+    ReadOnly Fo16 As New Font(FontName, 16 * 25.4F / 72, FontStyle.Regular, GraphicsUnit.World)
+    ReadOnly Fo18 As New Font(FontName, 18 * 25.4F / 72, FontStyle.Regular, GraphicsUnit.World)
+    ReadOnly Fo20 As New Font(FontName, 20 * 25.4F / 72, FontStyle.Regular, GraphicsUnit.World)
+    ReadOnly Fo36 As New Font(FontName, 36 * 25.4F / 72, FontStyle.Regular, GraphicsUnit.World)
 
 End Class

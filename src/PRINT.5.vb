@@ -29,7 +29,7 @@ Partial Friend Class PRINT
 
             j &= " 2"
             ' Every coordinate, offset and pen width below is in millimetres because of this unit.
-            g.PageUnit = GraphicsUnit.Millimeter
+            MmUnit(g)
 
             ' CInt throws on empty or non-numeric text, which lands in the Catch. A decimal entry
             ' is rounded to a whole millimetre.

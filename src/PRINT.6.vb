@@ -5,7 +5,7 @@ Partial Friend Class PRINT
     Private Sub PrintDocument3_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument3.PrintPage
 
         ' Draws one free-layout card page. All positions and sizes are in millimetres, because
-        ' PageUnit is set to Millimeter below. Each item is switched off by putting exactly "0" in
+        ' MmUnit sets millimetre units below. Each item is switched off by putting exactly "0" in
         ' its X field. Any item whose fields fail IsAllDigit2 shows a message and leaves the
         ' handler. Leaving early does not cancel the page: HasMorePages stays False, so whatever
         ' was drawn before the failing item still prints as the only page. S collects a step
@@ -23,7 +23,7 @@ Partial Friend Class PRINT
             With e.Graphics
                 ' Millimetre units apply to everything drawn through e.Graphics, including pen
                 ' widths, box sizes and the picture rectangle.
-                .PageUnit = System.Drawing.GraphicsUnit.Millimeter
+                MmUnit(e.Graphics)
 
                 '-------------------------------------------------------------------
                 S = S & " 2（フリーフォーマット）"
@@ -1023,7 +1023,7 @@ ERR_DATA_G4:
                         ' Image.FromFile keeps the file open until the image is disposed, so it is
                         ' disposed right after drawing.
                         Dim File As System.Drawing.Image = System.Drawing.Image.FromFile(F)
-                        .PageUnit = System.Drawing.GraphicsUnit.Millimeter
+                        MmUnit(e.Graphics)
                         .DrawImage(File, New Rectangle(CInt(Text_G1.Text), CInt(Text_G2.Text), CInt(Text_G3.Text), CInt(Text_G4.Text)))
                         ' A card is always a single page. HasMorePages is already False when no
                         ' picture is drawn.

@@ -46,16 +46,17 @@ Public Class PrintTests
         Application.DoEvents()
     End Sub
 
-    ''' <summary>印刷ページの処理を 148x100mm（はがき横）のビットマップへ描き、黒・赤の点の数を返す</summary>
-    Private Function DrawPage(Handler As String) As Integer
+    ''' <summary>印刷ページの処理を 148x100mm（はがき横、96dpi）のビットマップへ描き、黒・赤の点を返す</summary>
+    Private Function DrawPage(Handler As String) As HashSet(Of Point)
         Using bmp As New Bitmap(583, 394), g = Graphics.FromImage(bmp)
+            bmp.SetResolution(96, 96)
             g.Clear(Color.White)
             Dim e As New PrintPageEventArgs(g, New Rectangle(0, 0, 583, 394), New Rectangle(0, 0, 583, 394), New PageSettings())
             GetType(JALVOLIN.PRINT).GetMethod(Handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(P, {P, e})
-            Dim n = 0
+            Dim n As New HashSet(Of Point)
             For x = 0 To bmp.Width - 1 Step 2
                 For y = 0 To bmp.Height - 1 Step 2
-                    If bmp.GetPixel(x, y).GetBrightness() < 0.6 Then n += 1
+                    If bmp.GetPixel(x, y).GetBrightness() < 0.6 Then n.Add(New Point(x, y))
                 Next
             Next
             Return n
@@ -90,21 +91,28 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub CurrentCard_WhiteAndFreeLayouts_DrawTheCardWithoutError()
+    Public Sub CurrentCard_WhiteAndFreeLayouts_DrawTheCardWithTextInPlace()
         OpenPrint()
         For i = 0 To 32 : JALVOLIN.Module1.Dt_QSO(i) = "" : Next
         JALVOLIN.Module1.Dt_QSO(1) = "JA9PRT" : JALVOLIN.Module1.Dt_QSO(26) = "JA9PRT"
         JALVOLIN.Module1.rNum = 1
         P.linePrintDT(1, 0) = "2001/01/01 10:00" : P.linePrintDT(1, 1) = "7.012" : P.linePrintDT(1, 2) = "CW" : P.linePrintDT(1, 3) = "599"
         P.Radio_Form1.Checked = True
-        Dim white = DrawPage("PrintDocument2_PrintPage")
+        Dim white = DrawPage("PrintDocument2_PrintPage").Count
         P.Radio_Form3.Checked = True
-        Dim frameOnly = DrawPage("PrintDocument2_PrintPage")
+        Dim frameOnly = DrawPage("PrintDocument2_PrintPage").Count
         Assert.True(white > frameOnly AndAlso frameOnly > 0, white & " / " & frameOnly)
         ' フリー様式：画面の初期値の直線の太さ 0.5 は数値の確認で止まるため 1 に
         P.Radio_Form2.Checked = True
         For Each t In {P.Text_L2, P.Text_L12, P.Text_L22, P.Text_L32} : t.Text = "1" : Next
-        Assert.True(DrawPage("PrintDocument3_PrintPage") > 0)
+        Dim free = DrawPage("PrintDocument3_PrintPage")
+        Assert.True(free.Count > 0)
+        ' SWL 様式だけが描く "To SWL" は左 27mm・上 5mm から（文字の位置もミリ単位）
+        P.Text_SWL.Text = "JA9PRT" : P.Radio_Form5.Checked = True
+        Dim swl = DrawPage("PrintDocument3_PrintPage")
+        swl.ExceptWith(free)
+        Assert.InRange(swl.Min(Function(d) d.X) * 25.4 / 96, 26.0, 30.0)
+        Assert.InRange(swl.Min(Function(d) d.Y) * 25.4 / 96, 4.0, 8.0)
         P.Radio_Form1.Checked = True
     End Sub
 
